@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TérbeliToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MűveletekSorrendjeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AlapToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents KözépfokToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NehézToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MüveletekSorrendjeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AlapToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents KözépfokToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents NehézToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TerületToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripSeparator
+    Friend WithEvents FeladatlapNyomtatásaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FeladatokKészítéseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents btn_adatokimportallasa As Button
+    Friend WithEvents gyszorzotabla_kicsi As ToolStripMenuItem
+    Friend WithEvents szorzotabla_nagy As ToolStripMenuItem
+    Friend WithEvents Kics110ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Nagy1020ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents szorzotabla_vegyes As ToolStripMenuItem
+    Friend WithEvents Vegyes120ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Button1 As Button
+    Friend WithEvents FelszínToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents TérfogatToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents txt_ezresekrebontas As Label
+    Friend WithEvents TérfogatCseppfolyósToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TérfogatVegyesToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TömegToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents KépletekToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents KerületToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents VegyesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VegyesToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TerületToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents TérfogatToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents FelszínToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents VegyesToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents AlakzatokToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents SíkbeliToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TérbeliToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents VegyesToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents txt_mi_vana_kepen As Label
+    Friend WithEvents txt_irasjel As Label
+    Friend WithEvents SzövegesFeladatokToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents KerületToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents NégyzetToolStripMenuItem As ToolStripMenuItem
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem46 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As ToolStripMenuItem
+    Friend WithEvents NegatívSzámokToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ÖsszeadásToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents KivonásToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SzorzásToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OsztásToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NegatívSzámokToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ÖsszeadásToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents KivonásToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents SzorzásToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents OsztásToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TerületToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents NégyzetToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents TéglalapToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents HáromszögToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TerületToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents NégyzetToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents TéglalapToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As ToolStripSeparator
+    Friend WithEvents ÖsszehasonlításToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem48 As ToolStripSeparator
+    Friend WithEvents ÖsszehasonlításToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents txt_szov_feladat1 As Label
+    Friend WithEvents txt_szov_feladat2 As Label
+    Friend WithEvents txt_szov_feladat3 As Label
+    Friend WithEvents txt_szov_feladat4 As Label
+    Friend WithEvents txt_szov_feladat5 As Label
+    Friend WithEvents txt_szov_feladat6 As Label
+    Friend WithEvents txt_szov_feladat7 As Label
+    Friend WithEvents txt_szovegesfeladat As Label
+    Friend WithEvents VersionInfoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem50 As ToolStripSeparator
+    Friend WithEvents SajátFeltételekAlapjánToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem51 As ToolStripSeparator
+    Friend WithEvents SajátFeltételekAlapjánToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem52 As ToolStripSeparator
+    Friend WithEvents SajátFeltételekAlapjánToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Panel_sajat As Panel
+    Friend WithEvents chk_kevert_pn As CheckBox
+    Friend WithEvents chk_negativ As CheckBox
+    Friend WithEvents chk_pozitiv As CheckBox
+    Friend WithEvents Panel4 As Panel
+End Class
