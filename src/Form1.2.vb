@@ -50,6 +50,22 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Writes a word problem over the seven word-problem labels, a line each, and the whole text into
+    ''' txt_szovegesfeladat, which the activity log and the worksheet builder read as the task.
+    ''' </summary>
+    Public Sub szoveges_feladat_kiir(ParamArray sorok() As String)
+        Dim cimkek() As Label = {txt_szov_feladat1, txt_szov_feladat2, txt_szov_feladat3, txt_szov_feladat4, txt_szov_feladat5, txt_szov_feladat6, txt_szov_feladat7}
+        For i = 0 To cimkek.Length - 1
+            If i < sorok.Length Then
+                cimkek(i).Text = sorok(i)
+            Else
+                cimkek(i).Text = ""
+            End If
+        Next
+        txt_szovegesfeladat.Text = String.Join(" ", sorok)
+    End Sub
+
     Public Sub szoveg_alap_teszt()
         Panel_sajat.Visible = False
         ' Clearing this keeps log_teszt from labelling test rows with a stale word-problem title.

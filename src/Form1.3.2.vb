@@ -2245,6 +2245,167 @@ Partial Public Class Form1
             txt_feladat.Text = Convert.ToString(szorzo_elso) & " . " & Convert.ToString(szorzo_masodik) & " = "
             txt_megoldás.Text = Convert.ToString(szorzo_elso * szorzo_masodik)
         End If
+        If feladat_tipusa = "sajat_szorzotabla" Then
+
+            txt_megoldás.Visible = False
+            ' The table is the ticked box of Panel_szorzotabla, 2 to 9; the second factor is 1 to
+            ' 10. With no box ticked there is no table, and the task stays as it was.
+            Dim szorzotabla As Integer = 0
+            If chk_2.Checked = True Then szorzotabla = 2
+            If chk_3.Checked = True Then szorzotabla = 3
+            If chk_4.Checked = True Then szorzotabla = 4
+            If chk_5.Checked = True Then szorzotabla = 5
+            If chk_6.Checked = True Then szorzotabla = 6
+            If chk_7.Checked = True Then szorzotabla = 7
+            If chk_8.Checked = True Then szorzotabla = 8
+            If chk_9.Checked = True Then szorzotabla = 9
+            If szorzotabla > 0 Then
+                Dim szorzo_masodik As Integer = random.Next(1, 11)
+                txt_feladat.Text = Convert.ToString(szorzotabla) & " . " & Convert.ToString(szorzo_masodik) & " = "
+                txt_megoldás.Text = Convert.ToString(szorzotabla * szorzo_masodik)
+            End If
+        End If
+        If feladat_tipusa = "_sajat" Then
+
+            txt_megoldás.Visible = False
+            ' Addition, subtraction and multiplication share this kind; the title tells which
+            ' one it is. The count box gives how many numbers the task joins, and each number
+            ' is drawn between the minimum and the maximum, then gets the chosen sign.
+            Dim muveleti_jel As String = " + "
+            If txt_feladatcim.Text.Contains("Kivonás") Then muveleti_jel = " - "
+            If txt_feladatcim.Text.Contains("Szorzás") Then muveleti_jel = " . "
+            Dim darab As Integer = 2
+            If chk_3_szam.Checked = True Then darab = 3
+            If chk_4_szam.Checked = True Then darab = 4
+            If chk_5_szam.Checked = True Then darab = 5
+            ' The fields were checked by the panel's OK button. Before that, or if they were
+            ' changed since, a field that is not a whole number leaves the task as it was.
+            Try
+                Dim sajat_min As Integer = Convert.ToInt32(txt_sajat_min.Text)
+                Dim sajat_max As Integer = Convert.ToInt32(txt_sajat_max.Text)
+                Dim sajat_feladat As String = ""
+                Dim sajat_eredmeny As Double = 0
+                For i = 1 To darab
+                    Dim szam As Double = random.Next(sajat_min, sajat_max + 1)
+                    If chk_tizedes.Checked = True Then
+                        ' A decimal number with two places, still between the minimum and the
+                        ' maximum, e.g. 37.45.
+                        szam = random.Next(sajat_min, sajat_max) + random.Next(1, 100) / 100
+                    End If
+                    If chk_pozitiv.Checked = True Then szam = Math.Abs(szam)
+                    If chk_negativ.Checked = True Then szam = -Math.Abs(szam)
+                    If chk_kevert_pn.Checked = True And random.Next(1, 3) = 1 Then szam = -szam
+                    ' Negative numbers stand in brackets, as in the other negative-number kinds.
+                    If szam < 0 Then
+                        sajat_feladat = sajat_feladat & "(" & Convert.ToString(szam) & ")"
+                    Else
+                        sajat_feladat = sajat_feladat & Convert.ToString(szam)
+                    End If
+                    If i = 1 Then
+                        sajat_eredmeny = szam
+                    Else
+                        If muveleti_jel = " + " Then sajat_eredmeny = sajat_eredmeny + szam
+                        If muveleti_jel = " - " Then sajat_eredmeny = sajat_eredmeny - szam
+                        If muveleti_jel = " . " Then sajat_eredmeny = sajat_eredmeny * szam
+                    End If
+                    If i < darab Then sajat_feladat = sajat_feladat & muveleti_jel
+                Next
+                txt_feladat.Text = sajat_feladat & " = "
+                txt_megoldás.Text = Convert.ToString(sajat_eredmeny)
+            Catch ex As Exception
+            End Try
+        End If
+
+        ' Word problems. The rhombus and the parallelogram reuse the square's and the rectangle's
+        ' kinds, so the shape is read from the end of the title, e.g. "kerület-rombusz".
+        If feladat_tipusa = "kerulet_szoveg_negyzet" Then
+            txt_megoldás.Visible = False
+            Dim alakzat As String = txt_feladatcim.Text.Substring(txt_feladatcim.Text.LastIndexOf("-") + 1)
+            elso_szam = random.Next(2, 51)
+            szoveges_feladat_kiir("Egy " & alakzat & " alakú kert oldala " & Convert.ToString(elso_szam) & " m.",
+                                  "A kertet körbe kerítik.",
+                                  "Hány méter kerítés kell hozzá?")
+            txt_megoldás.Text = Convert.ToString(4 * elso_szam)
+        End If
+        If feladat_tipusa = "kerulet_szoveg_teglalap" Then
+            txt_megoldás.Visible = False
+            Dim alakzat As String = txt_feladatcim.Text.Substring(txt_feladatcim.Text.LastIndexOf("-") + 1)
+            elso_szam = random.Next(3, 51)
+            masodik_szam = random.Next(2, elso_szam)
+            szoveges_feladat_kiir("Egy " & alakzat & " alakú kert egyik oldala " & Convert.ToString(elso_szam) & " m,",
+                                  "a másik oldala " & Convert.ToString(masodik_szam) & " m.",
+                                  "A kertet körbe kerítik.",
+                                  "Hány méter kerítés kell hozzá?")
+            txt_megoldás.Text = Convert.ToString(2 * (elso_szam + masodik_szam))
+        End If
+        If feladat_tipusa = "kerulet_szoveg_haromszog" Then
+            txt_megoldás.Visible = False
+            ' The third side is shorter than the other two together and longer than their
+            ' difference, so the three sides make a triangle.
+            elso_szam = random.Next(2, 51)
+            masodik_szam = random.Next(2, 51)
+            harmadik_szam = random.Next(Math.Abs(elso_szam - masodik_szam) + 1, elso_szam + masodik_szam)
+            szoveges_feladat_kiir("Egy háromszög alakú kert oldalai",
+                                  Convert.ToString(elso_szam) & " m, " & Convert.ToString(masodik_szam) & " m és " & Convert.ToString(harmadik_szam) & " m.",
+                                  "A kertet körbe kerítik.",
+                                  "Hány méter kerítés kell hozzá?")
+            txt_megoldás.Text = Convert.ToString(elso_szam + masodik_szam + harmadik_szam)
+        End If
+        If feladat_tipusa = "terulet_szoveg_negyzet" Then
+            txt_megoldás.Visible = False
+            elso_szam = random.Next(2, 51)
+            szoveges_feladat_kiir("Egy négyzet alakú kert oldala " & Convert.ToString(elso_szam) & " m.",
+                                  "Hány négyzetméter a kert területe?")
+            txt_megoldás.Text = Convert.ToString(elso_szam * elso_szam)
+        End If
+        If feladat_tipusa = "terulet_szoveg_teglalap" Then
+            txt_megoldás.Visible = False
+            Dim alakzat As String = txt_feladatcim.Text.Substring(txt_feladatcim.Text.LastIndexOf("-") + 1)
+            elso_szam = random.Next(3, 51)
+            masodik_szam = random.Next(2, elso_szam)
+            ' A rectangle has two sides; a rhombus and a parallelogram a side and the height on
+            ' it, which is shorter than the side.
+            Dim szoveg_masodik_sor As String
+            If alakzat = "téglalap" Then
+                szoveg_masodik_sor = "a másik oldala " & Convert.ToString(masodik_szam) & " m."
+            Else
+                szoveg_masodik_sor = "az oldalhoz tartozó magassága " & Convert.ToString(masodik_szam) & " m."
+            End If
+            szoveges_feladat_kiir("Egy " & alakzat & " alakú kert egyik oldala " & Convert.ToString(elso_szam) & " m,",
+                                  szoveg_masodik_sor,
+                                  "Hány négyzetméter a kert területe?")
+            txt_megoldás.Text = Convert.ToString(elso_szam * masodik_szam)
+        End If
+
+        If feladat_tipusa = "osztaskicsi_100t" Then
+            txt_megoldás.Visible = False
+            ' The dividend is 1 to 99 and the divisor is larger, up to 100, so the quotient is
+            ' below 1, e.g. 3 : 8 gives 0.375.
+            elso_szam = random.Next(1, 100)
+            masodik_szam = random.Next(elso_szam + 1, 101)
+
+            txt_feladat.Text = Convert.ToString(elso_szam) & " : " & Convert.ToString(masodik_szam) & " = "
+            txt_megoldás.Text = Convert.ToString(elso_szam / masodik_szam)
+        End If
+
+        If feladat_tipusa = "atlag" Then
+            txt_megoldás.Visible = False
+            ' Three to five numbers from 1 to 100. The first one is raised until the sum divides
+            ' by the count, so the average is a whole number: 12; 45; 78 gives 45.
+            Dim darab As Integer = random.Next(3, 6)
+            Dim szamok(darab - 1) As Integer
+            Dim osszeg As Integer = 0
+            For i = 0 To darab - 1
+                szamok(i) = random.Next(1, 101)
+                osszeg = osszeg + szamok(i)
+            Next
+            If osszeg Mod darab > 0 Then
+                szamok(0) = szamok(0) + darab - osszeg Mod darab
+                osszeg = osszeg + darab - osszeg Mod darab
+            End If
+            txt_feladat.Text = String.Join("; ", szamok) & " átlaga = "
+            txt_megoldás.Text = Convert.ToString(osszeg / darab)
+        End If
         ' Fills the thousands-separated note from the expected answer. For a shape name or a
         ' formula the Double conversion throws, the empty Catch swallows it, and the note keeps
         ' the text it showed for the previous exercise.
