@@ -2427,6 +2427,8 @@ Partial Public Class Form1
         megoldott_feladat += 1
         txt_feladatszam.Text = "Feladatok száma: " & Convert.ToString(megoldott_feladat)
         txt_tesztfeladatokossz.Text = "Feladatok száma: " & Convert.ToString(megoldott_feladat)
+        ' Every task made here gets its row in the activity log.
+        log_teszt()
 
     End Sub
 

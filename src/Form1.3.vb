@@ -123,7 +123,6 @@ Partial Public Class Form1
         txt_feladatcim.Text = "Gyakorló: Hosszúság m.e."
         szoveg_alap_gyakorlo()
         feladatok()
-        log_teszt()
 
     End Sub
 
@@ -568,7 +567,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem14.Click
 
         feladat_tipusa = "osztastizedes"
         txt_feladatcim.Text = "Gyakorló: Osztás tizedes számmal"
@@ -589,10 +588,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This sets the same type and title as the handler for ToolStripMenuItem13, so both menu items
-    ''' open the same exercise.
+    ''' This handles no menu item; it sets the same type and title as the handler for
+    ''' ToolStripMenuItem13.
     ''' </summary>
-    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles ToolStripMenuItem14.Click
+    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
 
         feladat_tipusa = "osztasketjegyu"
         txt_feladatcim.Text = "Gyakorló: Osztás kétjegyű számmal"
