@@ -121,7 +121,7 @@ Partial Public Class Form1
             If kombinacio = 5 Then
                 pic_feladat.Image = My.Resources.gula
                 txt_megoldás.Text = "Gúla"
-                txt_mi_vana_kepen.Text = "data\hula.jpg"
+                txt_mi_vana_kepen.Text = "data\gula.jpg"
             End If
             If kombinacio = 6 Then
                 pic_feladat.Image = My.Resources.gomb
@@ -796,7 +796,7 @@ Partial Public Class Form1
             End If
             If kombinacio = 18 Then
                 txt_feladat.Text = elso_szam & "dg --> mg"
-                txt_megoldás.Text = Convert.ToString(elso_szam * 10)
+                txt_megoldás.Text = Convert.ToString(elso_szam * 100)
             End If
             If kombinacio = 19 Then
                 txt_feladat.Text = elso_szam & "mg --> dg"
@@ -829,7 +829,7 @@ Partial Public Class Form1
             End If
             If kombinacio = 25 Then
                 txt_feladat.Text = Convert.ToString(elso_szam / 1000) & "q --> g"
-                txt_megoldás.Text = Convert.ToString((elso_szam / 1000) * 10000000)
+                txt_megoldás.Text = Convert.ToString((elso_szam / 1000) * 100000)
             End If
         End If
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''  feltölések
@@ -912,7 +912,7 @@ Partial Public Class Form1
                 txt_megoldás.Text = Convert.ToString((elso_szam * 10) / 1000)
             End If
             If kombinacio = 17 Then
-                txt_feladat.Text = (elso_szam * 1000) & "cm^3 --> m^2"
+                txt_feladat.Text = (elso_szam * 1000) & "cm^3 --> m^3"
                 txt_megoldás.Text = Convert.ToString((elso_szam * 1000) / 1000000)
             End If
             If kombinacio = 18 Then
@@ -961,7 +961,7 @@ Partial Public Class Form1
             End If
             If kombinacio = 28 Then
                 txt_feladat.Text = elso_szam & "dl --> m^3"
-                txt_megoldás.Text = Convert.ToString(elso_szam / 10)
+                txt_megoldás.Text = Convert.ToString(elso_szam / 10000)
             End If
             If kombinacio = 29 Then
                 txt_feladat.Text = Convert.ToString(elso_szam / 100) & "l --> mm^3"
@@ -1055,7 +1055,7 @@ Partial Public Class Form1
                 txt_megoldás.Text = Convert.ToString(elso_szam / 100)
             End If
             If kombinacio = 14 Then
-                txt_feladat.Text = elso_szam & "cl --> cl"
+                txt_feladat.Text = elso_szam & "cl --> dl"
                 txt_megoldás.Text = Convert.ToString(elso_szam / 10)
             End If
             If kombinacio = 15 Then
@@ -1163,7 +1163,7 @@ Partial Public Class Form1
                 txt_megoldás.Text = Convert.ToString((elso_szam * 10) / 1000)
             End If
             If kombinacio = 17 Then
-                txt_feladat.Text = (elso_szam * 1000) & "cm^3 --> m^2"
+                txt_feladat.Text = (elso_szam * 1000) & "cm^3 --> m^3"
                 txt_megoldás.Text = Convert.ToString((elso_szam * 1000) / 1000000)
             End If
             If kombinacio = 18 Then
@@ -1235,7 +1235,7 @@ Partial Public Class Form1
                 txt_megoldás.Text = Convert.ToString(elso_szam * 1000000)
             End If
             If kombinacio = 12 Then
-                txt_feladat.Text = elso_szam & " km2 --> cm"
+                txt_feladat.Text = elso_szam & " km --> cm"
                 txt_megoldás.Text = Convert.ToString(elso_szam * 100000)
             End If
             If kombinacio = 13 Then
@@ -1258,7 +1258,7 @@ Partial Public Class Form1
             End If
             If kombinacio = 17 Then
                 txt_feladat.Text = (elso_szam * 1000) & " cm --> m"
-                txt_megoldás.Text = Convert.ToString((elso_szam * 1000) / 10)
+                txt_megoldás.Text = Convert.ToString((elso_szam * 1000) / 100)
             End If
             If kombinacio = 18 Then
                 txt_feladat.Text = (elso_szam * 100) & " dm --> m"
