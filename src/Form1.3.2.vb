@@ -1325,7 +1325,7 @@ Partial Public Class Form1
                 ' 12, masodik_szam 3, maradek 1 and eredmeny -1 the prompt is
                 ' "[12.(15)+3-(-36)].-3=", and the answer is (180 + 3 + 36) * -3 = -657.
                 txt_feladat.Text = "[" & Convert.ToString(elso_szam * maradek) & "." & "(" & Convert.ToString(((masodik_szam * maradek) + elso_szam)) &
-                ")" & "+" & Convert.ToString(masodik_szam) & "-" & "(" & Convert.ToString(((masodik_szam * elso_szam * eredmeny))) & "]" & "." &
+                ")" & "+" & Convert.ToString(masodik_szam) & "-" & "(" & Convert.ToString(((masodik_szam * elso_szam * eredmeny))) & ")" & "]" & "." &
                 Convert.ToString(masodik_szam * eredmeny) & "="
                 txt_megoldás.Text = Convert.ToString(((((elso_szam * maradek) * ((masodik_szam * maradek) + elso_szam) + masodik_szam) - (masodik_szam * elso_szam * eredmeny)) * masodik_szam * eredmeny))
             End If
@@ -1411,7 +1411,7 @@ Partial Public Class Form1
             End If
 
             If kombinacio = 3 Then
-                txt_feladat.Text = Convert.ToString(elso_szam * maradek) & "-" & "(" & Convert.ToString(masodik_szam - elso_szam * maradek) &
+                txt_feladat.Text = Convert.ToString(elso_szam * maradek) & "-" & "(" & Convert.ToString(elso_szam * maradek - masodik_szam) &
                 ")" & "." & Convert.ToString(masodik_szam) & "+" & "(" & Convert.ToString(masodik_szam * elso_szam * eredmeny) & ")" & "="
                 txt_megoldás.Text = Convert.ToString(((elso_szam * maradek) - ((elso_szam * maradek) - masodik_szam) * masodik_szam + (masodik_szam * elso_szam * eredmeny)))
             End If
@@ -1479,7 +1479,7 @@ Partial Public Class Form1
             End If
 
             If kombinacio = 3 Then
-                txt_feladat.Text = Convert.ToString(elso_szam + 50) & "-" & Convert.ToString(masodik_szam - elso_szam) & "." & Convert.ToString(masodik_szam) & "+" & Convert.ToString(masodik_szam * elso_szam * eredmeny) & " ="
+                txt_feladat.Text = Convert.ToString(elso_szam + 50) & "-" & Convert.ToString(elso_szam - masodik_szam) & "." & Convert.ToString(masodik_szam) & "+" & Convert.ToString(masodik_szam * elso_szam * eredmeny) & " ="
                 txt_megoldás.Text = Convert.ToString(((elso_szam + 50) - (((elso_szam) - (masodik_szam)) * masodik_szam)) + (masodik_szam * elso_szam * eredmeny))
             End If
 
