@@ -2379,10 +2379,11 @@ Partial Public Class Form1
 
         If feladat_tipusa = "osztaskicsi_100t" Then
             txt_megoldás.Visible = False
-            ' The dividend is 1 to 99 and the divisor is larger, up to 100, so the quotient is
-            ' below 1, e.g. 3 : 8 gives 0.375.
-            elso_szam = random.Next(1, 100)
-            masodik_szam = random.Next(elso_szam + 1, 101)
+            ' The divisor divides 100 and the dividend is smaller than it, so the quotient is
+            ' below 1 with at most two decimals, e.g. 3 : 4 gives 0.75 and 7 : 20 gives 0.35.
+            Dim osztok() As Integer = {2, 4, 5, 10, 20, 25, 50, 100}
+            masodik_szam = osztok(random.Next(0, osztok.Length))
+            elso_szam = random.Next(1, masodik_szam)
 
             txt_feladat.Text = Convert.ToString(elso_szam) & " : " & Convert.ToString(masodik_szam) & " = "
             txt_megoldás.Text = Convert.ToString(elso_szam / masodik_szam)

@@ -178,12 +178,16 @@ Public Class FeladatTipusTest
         Futtat(Sub()
                    Dim f = Urlapok.Form1
                    f.KisebbSzámOsztásaegésztizedesToolStripMenuItem.PerformClick()
-                   Dim m = Regex.Match(f.txt_feladat.Text, "^(\d+) : (\d+) = $")
-                   Assert.True(m.Success, f.txt_feladat.Text)
-                   Dim osztando = CInt(m.Groups(1).Value), oszto = CInt(m.Groups(2).Value)
-                   Assert.True(osztando < oszto, f.txt_feladat.Text)
-                   Assert.Equal(Convert.ToString(osztando / oszto), f.txt_megoldás.Text)
-                   JoValasz(f)
+                   For i = 1 To 15
+                       If i > 1 Then f.btn_kovetkezo.PerformClick()
+                       Dim m = Regex.Match(f.txt_feladat.Text, "^(\d+) : (\d+) = $")
+                       Assert.True(m.Success, f.txt_feladat.Text)
+                       Dim osztando = CInt(m.Groups(1).Value), oszto = CInt(m.Groups(2).Value)
+                       ' A smaller number by a larger one, with a quotient of at most two decimals.
+                       Assert.True(osztando < oszto And osztando * 100 Mod oszto = 0, f.txt_feladat.Text)
+                       Assert.Equal(Convert.ToString(osztando / oszto), f.txt_megoldás.Text)
+                       JoValasz(f)
+                   Next
                End Sub)
     End Sub
 
