@@ -2318,9 +2318,9 @@ Partial Public Class Form1
 
         ' Word problems. The rhombus and the parallelogram reuse the square's and the rectangle's
         ' kinds, so the shape is read from the end of the title, e.g. "kerület-rombusz".
+        Dim alakzat As String = txt_feladatcim.Text.Substring(txt_feladatcim.Text.LastIndexOf("-") + 1)
         If feladat_tipusa = "kerulet_szoveg_negyzet" Then
             txt_megoldás.Visible = False
-            Dim alakzat As String = txt_feladatcim.Text.Substring(txt_feladatcim.Text.LastIndexOf("-") + 1)
             elso_szam = random.Next(2, 51)
             szoveges_feladat_kiir("Egy " & alakzat & " alakú kert oldala " & Convert.ToString(elso_szam) & " m.",
                                   "A kertet körbe kerítik.",
@@ -2329,7 +2329,6 @@ Partial Public Class Form1
         End If
         If feladat_tipusa = "kerulet_szoveg_teglalap" Then
             txt_megoldás.Visible = False
-            Dim alakzat As String = txt_feladatcim.Text.Substring(txt_feladatcim.Text.LastIndexOf("-") + 1)
             elso_szam = random.Next(3, 51)
             masodik_szam = random.Next(2, elso_szam)
             szoveges_feladat_kiir("Egy " & alakzat & " alakú kert egyik oldala " & Convert.ToString(elso_szam) & " m,",
@@ -2360,7 +2359,6 @@ Partial Public Class Form1
         End If
         If feladat_tipusa = "terulet_szoveg_teglalap" Then
             txt_megoldás.Visible = False
-            Dim alakzat As String = txt_feladatcim.Text.Substring(txt_feladatcim.Text.LastIndexOf("-") + 1)
             elso_szam = random.Next(3, 51)
             masodik_szam = random.Next(2, elso_szam)
             ' A rectangle has two sides; a rhombus and a parallelogram a side and the height on
@@ -2401,8 +2399,9 @@ Partial Public Class Form1
                 osszeg = osszeg + szamok(i)
             Next
             If osszeg Mod darab > 0 Then
-                szamok(0) = szamok(0) + darab - osszeg Mod darab
-                osszeg = osszeg + darab - osszeg Mod darab
+                Dim potlas As Integer = darab - osszeg Mod darab
+                szamok(0) = szamok(0) + potlas
+                osszeg = osszeg + potlas
             End If
             txt_feladat.Text = String.Join("; ", szamok) & " átlaga = "
             txt_megoldás.Text = Convert.ToString(osszeg / darab)
