@@ -2407,8 +2407,7 @@ Partial Public Class Form1
             txt_megoldás.Text = Convert.ToString(osszeg / darab)
         End If
         ' Fills the thousands-separated note from the expected answer. For a shape name or a
-        ' formula the Double conversion throws, the empty Catch swallows it, and the note keeps
-        ' the text it showed for the previous exercise.
+        ' formula the Double conversion throws, and the Catch resets the note to "-".
         Try
             Dim n As Integer
             ' The text was written by Convert.ToString under the current culture and is read back
@@ -2421,6 +2420,7 @@ Partial Public Class Form1
             ' 34700 becomes "34,700" under en-US; other cultures use their own group sign.
             txt_ezresekrebontas.Text = "Megjegyzés: " & CType(n, Integer).ToString("N0")
         Catch ex As Exception
+            txt_ezresekrebontas.Text = "Megjegyzés: -"
         End Try
         ' The counter goes up on every call, also when feladat_tipusa matched none of the blocks
         ' above; both labels get the same count.

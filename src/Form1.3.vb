@@ -137,8 +137,8 @@ Partial Public Class Form1
 
     Private Sub HosszúságToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HosszúságToolStripMenuItem1.Click
 
-        ' Unlike most test handlers, this one leaves txt_feladat and pic_feladat visible or hidden
-        ' as the previous handler set them.
+        txt_feladat.Visible = True
+        pic_feladat.Visible = False
         feladat_tipusa = "mertekegyseg hosszusag"
         txt_feladatcim.Text = "Teszt: Hosszúság m.e."
         szoveg_alap_teszt()
@@ -196,20 +196,10 @@ Partial Public Class Form1
                 txt_eredmeny.Text = "Rossz válasz / " + txt_megoldás.Text
 
                 'speciális eseteket vizsgálja, osztásnál amikor vagy az hányados vagy a maradék
+                ' The quotient cut short also counts, if it keeps the whole part: for 76.923 the
+                ' answers 76 and 76.92 are right, but 7 or 9 is not.
 
-                If feladat_tipusa = "osztas100t" And txt_megoldás.Text.Contains(válasz_texttbox.Text) = True Then
-
-                    teszt_eredmeny = teszt_eredmeny + 1
-
-                    txt_jomegoldas.Text = "Jó megoldások száma: " + Convert.ToString(teszt_eredmeny)
-
-                    txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
-
-                    txt_eredmeny.Text = "Jó válasz"
-
-                End If
-
-                If feladat_tipusa = "osztasketjegyu" And txt_megoldás.Text.Contains(válasz_texttbox.Text) = True Then
+                If feladat_tipusa = "osztas100t" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
 
                     teszt_eredmeny = teszt_eredmeny + 1
 
@@ -221,7 +211,7 @@ Partial Public Class Form1
 
                 End If
 
-                If feladat_tipusa = "osztastizedes" And txt_megoldás.Text.Contains(válasz_texttbox.Text) = True Then
+                If feladat_tipusa = "osztasketjegyu" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
 
                     teszt_eredmeny = teszt_eredmeny + 1
 
@@ -233,7 +223,19 @@ Partial Public Class Form1
 
                 End If
 
-                If feladat_tipusa = "osztasnegativ-" And txt_megoldás.Text.Contains(válasz_texttbox.Text) = True Then
+                If feladat_tipusa = "osztastizedes" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
+
+                    teszt_eredmeny = teszt_eredmeny + 1
+
+                    txt_jomegoldas.Text = "Jó megoldások száma: " + Convert.ToString(teszt_eredmeny)
+
+                    txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
+
+                    txt_eredmeny.Text = "Jó válasz"
+
+                End If
+
+                If feladat_tipusa = "osztasnegativ-" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
 
                     teszt_eredmeny = teszt_eredmeny + 1
 

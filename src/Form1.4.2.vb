@@ -96,6 +96,8 @@ Partial Public Class Form1
     ''' instead of szoveg_alap_gyakorlo.
     ''' </summary>
     Private Sub HosszúságToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HosszúságToolStripMenuItem1.Click
+        txt_feladat.Visible = True
+        pic_feladat.Visible = False
         feladat_tipusa = "mertekegyseg hosszusag"
         txt_feladatcim.Text = "Teszt: Hosszúság m.e."
         szoveg_alap_teszt()
@@ -138,35 +140,35 @@ Partial Public Class Form1
                 txt_eredmeny.Text = "Jó válasz"
             End If
 
-            ' The Contains checks sit inside this mismatch branch, so one click adds at most 1 to
+            ' The StartsWith checks sit inside this mismatch branch, so one click adds at most 1 to
             ' teszt_eredmeny.
             If Not válasz_texttbox.Text = txt_megoldás.Text Then
                 txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Red)
                 txt_eredmeny.Text = "Rossz válasz / " & txt_megoldás.Text
 
-                ' For the division types listed here, an answer also counts when its text appears
-                ' anywhere inside the solution text. For example, against a solution "12,5" the
-                ' answer "12" is also accepted.
-                If feladat_tipusa = "osztas100t" And txt_megoldás.Text.Contains(válasz_texttbox.Text) Then
+                ' For the division types listed here, an answer also counts when it is the start
+                ' of the solution text and keeps its whole part. For example, against a solution
+                ' "12,5" the answer "12" is also accepted, but "1" or "5" is not.
+                If feladat_tipusa = "osztas100t" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
                     txt_eredmeny.Text = "Jó válasz"
                 End If
 
-                If feladat_tipusa = "osztasketjegyu" And txt_megoldás.Text.Contains(válasz_texttbox.Text) Then
+                If feladat_tipusa = "osztasketjegyu" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
                     txt_eredmeny.Text = "Jó válasz"
                 End If
-                If feladat_tipusa = "osztastizedes" And txt_megoldás.Text.Contains(válasz_texttbox.Text) Then
+                If feladat_tipusa = "osztastizedes" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
                     txt_eredmeny.Text = "Jó válasz"
                 End If
-                If feladat_tipusa = "osztasnegativ-" And txt_megoldás.Text.Contains(válasz_texttbox.Text) Then
+                If feladat_tipusa = "osztasnegativ-" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
@@ -434,7 +436,7 @@ Partial Public Class Form1
         feladatok()
     End Sub
 
-    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OsztásTizedesSzámmalToolStripMenuItem.Click
         feladat_tipusa = "osztastizedes"
         txt_feladatcim.Text = "Gyakorló: Osztás tizedes számmal"
         szoveg_alap_gyakorlo()
@@ -451,10 +453,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This handler sets the key "osztasketjegyu" and the two-digit division title, the same as
-    ''' OsztásKétháromjegyűekkelToolStripMenuItem_Click.
+    ''' This handles no menu item; it sets the key "osztasketjegyu" and the two-digit division
+    ''' title, the same as OsztásKétháromjegyűekkelToolStripMenuItem_Click.
     ''' </summary>
-    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles OsztásTizedesSzámmalToolStripMenuItem.Click
+    Private Sub OsztásTizedesSzámmalToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
         feladat_tipusa = "osztasketjegyu"
         txt_feladatcim.Text = "Gyakorló: Osztás kétjegyű számmal"
         szoveg_alap_gyakorlo()

@@ -43,8 +43,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Unlike the table practice items, this one does not touch task box visibility, so it keeps
-    ''' whatever the previous kind set.
+    ''' Unlike the table practice items, this one does not touch task box visibility itself;
+    ''' szoveg_alap_gyakorlo shows txt_feladat and hides pic_feladat.
     ''' </summary>
     Private Sub FelszínToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FelszínToolStripMenuItem.Click
         feladat_tipusa = "terulet_me"
@@ -715,9 +715,9 @@ Partial Public Class Form1
             MessageBox.Show("HIBA:" + vbNewLine + "Nem választottál szorzótáblát.", "Információs ablak", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
             Panel_szorzotabla.Visible = False
+            txt_feladat.Visible = True
+            feladatok()
         End If
-        txt_feladat.Visible = True
-        feladatok()
     End Sub
 
     ''' <summary>

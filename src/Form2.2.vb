@@ -53,16 +53,16 @@ Public Class Form2
         If Form1.pic_feladat.Visible = True Then
             MsgBox("A képeket nem lehet a táblázatba importálni, csak nyomtatni: ", , "MATH")
             Try
-                If chk_ABcsoport.Checked = True Then
-                    ' The doubled count is written back into the text box. It is what the user
-                    ' sees afterwards and is the base if the button is clicked again with A/B
-                    ' still checked. For example, 5 becomes 10, and a second click makes it 20.
-                    feladatszam.Text = Convert.ToString(Convert.ToInt32(feladatszam.Text) * 2)
-                End If
                 ' Empty or non-numeric text makes Convert.ToInt32 throw. The empty Catch then ends
                 ' the step with no rows added. This branch runs before the empty-count warning
                 ' below is shown.
-                For I = 1 To Convert.ToInt32(feladatszam.Text)
+                Dim darab As Integer = Convert.ToInt32(feladatszam.Text)
+                If chk_ABcsoport.Checked = True Then
+                    ' The count is doubled here, not in the text box, so a second click with A/B
+                    ' still checked adds the same number again. For example, 5 gives 10 rows.
+                    darab = darab * 2
+                End If
+                For I = 1 To darab
                     'kiválasztott feladat típust, növekvő számban teszteli másik válogatások között.
                     Form1.btn_kovetkezo.PerformClick()
                     ' The row number is one more than the current row count, so numbering
@@ -94,12 +94,13 @@ Public Class Form2
         ' the method themselves.
         If feladatszam.Text <> "" And Form1.txt_feladatcim.Text <> "Feladat típusa - válassz a menüpontban" And Form1.pic_feladat.Visible = False Then
             Try
+                Dim darab As Integer = Convert.ToInt32(feladatszam.Text)
                 If chk_ABcsoport.Checked = True Then
-                    ' The same in-place doubling as in the picture branch. With A/B, 4 per group
-                    ' becomes 8 rows: rows 1 to 4 for A and 5 to 8 for B.
-                    feladatszam.Text = Convert.ToString(Convert.ToInt32(feladatszam.Text) * 2)
+                    ' The same doubling as in the picture branch. With A/B, 4 per group becomes 8
+                    ' rows: rows 1 to 4 for A and 5 to 8 for B.
+                    darab = darab * 2
                 End If
-                For I = 1 To Convert.ToInt32(feladatszam.Text)
+                For I = 1 To darab
                     'kiválasztott feladat típust, növekvő számban teszteli másik válogatások között.
                     Form1.btn_kovetkezo.PerformClick()
                     ' Numbering continues from the current row count, as in the picture branch.
@@ -155,9 +156,11 @@ Public Class Form2
 
             'mentés html-be ellenőrzés - számítás feladatokhoz
             If Form1.pic_feladat.Visible = False Then
-                ' When a file of that name already exists, nothing is built or written for this
-                ' branch.
+                ' When a file of that name already exists, nothing is built or written, and the
+                ' user is told so.
                 If IO.File.Exists(fileName) Then
+                    MsgBox("Teszt: Ezen a néven már van egy teszt elmentve, várj 1 percet. ", , "MATH")
+                    Exit Sub
                 Else
 
                     ' The RichTextBox is used only as a text buffer. Its text is written out as
@@ -226,12 +229,12 @@ Public Class Form2
                             c3.AppendText("<TD>Megoldások</TD >")
                             c3.AppendText("<TD>Megjegyzés</TD >")
                             c3.AppendText("</Tr></Tr>" + vbNewLine)
-                            ' Count / 2 is a Double, and assigning it to Integer rounds it. With 8
-                            ' rows this gives 4, so row i of group A is placed beside row i + 4 of
-                            ' group B. The layout relies on the first half of the rows being A and
-                            ' the second half being B, which the doubled count in Button4_Click
-                            ' produces.
-                            Dim osszlist As Integer = fleet_databaze.Items.Count / 2
+                            ' Half the rows, rounded up. With 8 rows this gives 4, so row i of
+                            ' group A is placed beside row i + 4 of group B. The layout relies on
+                            ' the first half of the rows being A and the second half being B,
+                            ' which the doubled count in Button4_Click produces. An odd count has
+                            ' no B row for the last A row, and the export ends in the Catch.
+                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
                             If fleet_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
                                     c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
@@ -279,7 +282,7 @@ Public Class Form2
                             c3.AppendText("</Tr></Tr>" + vbNewLine)
                             ' Same pairing as the teacher table: with 6 rows, row i is paired with
                             ' row i + 3.
-                            Dim osszlist As Integer = fleet_databaze.Items.Count / 2
+                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
                             If fleet_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
                                     c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
@@ -310,6 +313,7 @@ Public Class Form2
                         End If
                         If chk_ABcsoport.Checked = True Then c3.SaveFile("Teszt_AB_diak" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                     End If
+                    c3.Dispose()
                 End If
             End If
 
@@ -317,6 +321,8 @@ Public Class Form2
             'mentés html-be ellenőrzés - kép feladatokhoz
             If Form1.pic_feladat.Visible = True Then
                 If IO.File.Exists(fileName) Then
+                    MsgBox("Teszt: Ezen a néven már van egy teszt elmentve, várj 1 percet. ", , "MATH")
+                    Exit Sub
                 Else
 
                     Dim c3 As New RichTextBox
@@ -383,7 +389,7 @@ Public Class Form2
                             c3.AppendText("</Tr></Tr>" + vbNewLine)
                             ' Same half split as the calculation export: the first half of the
                             ' rows is A and the second half is B.
-                            Dim osszlist As Integer = fleet_databaze.Items.Count / 2
+                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
                             If fleet_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
                                     c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
@@ -430,7 +436,7 @@ Public Class Form2
                             c3.AppendText("<TD>B csoport</TD >")
                             c3.AppendText("</Tr></Tr>" + vbNewLine)
                             ' With 10 rows this gives 5, so row i is paired with row i + 5.
-                            Dim osszlist As Integer = fleet_databaze.Items.Count / 2
+                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
                             If fleet_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
                                     c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
@@ -460,6 +466,7 @@ Public Class Form2
                         End If
                         If chk_ABcsoport.Checked = True Then c3.SaveFile("Teszt_AB_diak" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                     End If
+                    c3.Dispose()
                 End If
             End If
 

@@ -17,9 +17,9 @@ Public Class aktivitasi_log
     End Sub
 
     ''' <summary>
-    ''' Writes the log as an HTML report in the current working directory. Any exception is
-    ''' swallowed by the empty Catch, for example a pupil name with characters not allowed in file
-    ''' names; then no file is written and no message is shown.
+    ''' Writes the log as an HTML report in the current working directory. Any exception, for
+    ''' example a pupil name with characters not allowed in file names, ends in the Catch, which
+    ''' tells the user that the export was not saved.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
@@ -85,7 +85,7 @@ Public Class aktivitasi_log
                     If aktvitas_databaze.Items.Count > -1 Then
                         For i As Integer = 0 To aktvitas_databaze.Items.Count - 1
                             ' Each row must have seven subitems, indexes 0 to 6, matching the
-                            ' columns. A shorter row throws, and the whole export is dropped.
+                            ' columns. A shorter row throws, and the whole export fails.
                             rtb.AppendText("<TD width=50>" & aktvitas_databaze.Items.Item(i).SubItems.Item(0).Text & "</TD >")
                             rtb.AppendText("<TD>" & aktvitas_databaze.Items.Item(i).SubItems.Item(1).Text & "</TD >")
                             rtb.AppendText("<TD>" & aktvitas_databaze.Items.Item(i).SubItems.Item(2).Text & "</TD >")
@@ -105,15 +105,16 @@ Public Class aktivitasi_log
                         rtb.AppendText("<p><b>Eredmény: " & Form1.txt_szazalek.Text & vbNewLine)
                     End If
 
-                    rtb.SaveFile("Export_" & Form1.txt_diakneve.Text & "_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
-                    MessageBox.Show("MATH:" & vbNewLine & "EXPORT el lett mentve" & vbNewLine & "Export_" & Form1.txt_diakneve.Text & "_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", "Információs ablak", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    rtb.SaveFile(fajlnev, RichTextBoxStreamType.PlainText)
+                    rtb.Dispose()
+                    MessageBox.Show("MATH:" & vbNewLine & "EXPORT el lett mentve" & vbNewLine & fajlnev, "Információs ablak", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 
                 End If
 
 
             Catch ex As Exception
-
+                MessageBox.Show("HIBA:" & vbNewLine & "Nem sikerült az EXPORT mentése." & vbNewLine & ex.Message, "Információs ablak", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
 
 

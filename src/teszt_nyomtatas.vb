@@ -49,11 +49,12 @@ Public Class teszt_nyomtatas
             ' In this branch each row's task text comes from Form1.txt_mi_vana_kepen.
             MsgBox("A képeket nem lehet a táblázatba importálni, csak nyomtatni: ", , "MATH")
             Try
-                ' The doubled count is written back into feladatszam. With A/B checked, 10 becomes
-                ' 20 and 20 rows are added: the first 10 form group A and the next 10 form group
-                ' B. The box keeps showing 20 afterwards.
-                If chk_ABcsoport.Checked Then feladatszam.Text = Convert.ToString(Convert.ToInt32(feladatszam.Text) * 2)
-                For i = 1 To Convert.ToInt32(feladatszam.Text)
+                ' With A/B checked the count is doubled here, not in feladatszam: 10 gives 20
+                ' rows, the first 10 form group A and the next 10 form group B. The box keeps
+                ' showing 10, so a second click adds 20 rows again.
+                Dim darab As Integer = Convert.ToInt32(feladatszam.Text)
+                If chk_ABcsoport.Checked Then darab = darab * 2
+                For i = 1 To darab
                     ' The click on Form1 must come before the reads below. It makes Form1 generate
                     ' the next task, and the item then copies Form1's text boxes.
                     Form1.btn_kovetkezo.PerformClick()
@@ -79,14 +80,14 @@ Public Class teszt_nyomtatas
         If Form1.txt_feladatcim.Text = "Feladat típusa - válassz a menüpontban" Then MessageBox.Show("Nem válaszoltál feladat típust.", "MATH - figyelmeztető", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         ' This is a separate If, not an Else. When a picture task is shown and txt_szovegesfeladat
-        ' also has text, both imports run, and the count is doubled a second time if A/B is
-        ' checked.
+        ' also has text, both imports run.
         If Form1.txt_szovegesfeladat.Text <> "" Then
             ' If the count is not a number, Convert.ToInt32 throws here. The empty Catch then ends
             ' this import without a message, keeping any rows already added.
             Try
-                If chk_ABcsoport.Checked Then feladatszam.Text = Convert.ToString(Convert.ToInt32(feladatszam.Text) * 2)
-                For i = 1 To Convert.ToInt32(feladatszam.Text)
+                Dim darab As Integer = Convert.ToInt32(feladatszam.Text)
+                If chk_ABcsoport.Checked Then darab = darab * 2
+                For i = 1 To darab
                     Form1.btn_kovetkezo.PerformClick()
                     Dim item As New ListViewItem(fleet_databaze.Items.Count + 1)
                     item.SubItems.Add(Form1.txt_szovegesfeladat.Text)
@@ -106,9 +107,10 @@ Public Class teszt_nyomtatas
             Try
                 ' Doubles the count as in the other branches, so group B gets the same number of
                 ' tasks as group A.
-                If chk_ABcsoport.Checked Then feladatszam.Text = Convert.ToString(Convert.ToInt32(feladatszam.Text) * 2)
+                Dim darab As Integer = Convert.ToInt32(feladatszam.Text)
+                If chk_ABcsoport.Checked Then darab = darab * 2
 
-                For i = 1 To Convert.ToInt32(feladatszam.Text)
+                For i = 1 To darab
                     Form1.btn_kovetkezo.PerformClick()
                     Dim item As New ListViewItem(fleet_databaze.Items.Count + 1)
                     item.SubItems.Add(Form1.txt_feladat.Text)
@@ -231,11 +233,11 @@ Public Class teszt_nyomtatas
                         Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
 
                         Dim megfelez As Integer
-                        ' The / operator gives a Double, and assigning it to an Integer rounds
-                        ' half to even. With 20 rows, megfelez is 10 and row 0 pairs with row 10.
-                        ' With 7 rows, 3.5 rounds to 4, row 3 asks for row 7, the index is out of
-                        ' range, and the Catch at the end shows the odd-count message.
-                        megfelez = fleet_databaze.Items.Count / 2
+                        ' Half the rows, rounded up. With 20 rows, megfelez is 10 and row 0 pairs
+                        ' with row 10. With an odd count such as 5, megfelez is 3, row 2 asks for
+                        ' row 5, the index is out of range, and the Catch at the end shows the
+                        ' odd-count message.
+                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
                         If fleet_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
                                 Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
@@ -295,7 +297,7 @@ Public Class teszt_nyomtatas
                         Mynewrequest.AppendText("<TD>B csoport</TD >")
                         Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
                         Dim megfelez As Integer
-                        megfelez = fleet_databaze.Items.Count / 2
+                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
                         If fleet_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
                                 Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
@@ -330,6 +332,7 @@ Public Class teszt_nyomtatas
                     If chk_Acsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_A_diak_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
                     If chk_ABcsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_AB_diak" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
                 End If
+                Mynewrequest.Dispose()
             End If
 
             ' This branch builds the same markup as the one above. Any change to the layout must
@@ -409,7 +412,7 @@ Public Class teszt_nyomtatas
                         Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
 
                         Dim megfelez As Integer
-                        megfelez = fleet_databaze.Items.Count / 2
+                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
                         If fleet_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
                                 Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
@@ -463,7 +466,7 @@ Public Class teszt_nyomtatas
                         Mynewrequest.AppendText("<TD>B csoport</TD >")
                         Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
                         Dim megfelez As Integer
-                        megfelez = fleet_databaze.Items.Count / 2
+                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
                         If fleet_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
                                 Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
@@ -496,20 +499,21 @@ Public Class teszt_nyomtatas
                     If chk_ABcsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_AB_diak" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
 
                 End If
+                Mynewrequest.Dispose()
 
             End If
 
             ' The message shows only the timestamp part of the file name, not the prefix.
             MessageBox.Show("MATH:" & vbNewLine & "Teszt sikeresen mentve" & vbNewLine & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", "Információs ablak", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
-            ' Any failure during the export ends up here. A message appears only when the row
-            ' count is odd, for example 7, because 7 / 2 rounds to 4 and 4 * 2 is not 7. Other
-            ' failures close with no message and no file written.
+            ' Any failure during the export ends up here. An odd row count, for example 7, gets
+            ' its own message, because 7 / 2 rounds to 4 and 4 * 2 is not 7. Other failures get
+            ' the general one.
             Dim megfelez As Integer
             megfelez = fleet_databaze.Items.Count
             megfelez = megfelez / 2
             If megfelez * 2 = fleet_databaze.Items.Count Then
-
+                MsgBox("Teszt: Nem sikerült a mentés, hiba lépett fel a programban. ", vbOKOnly, "MATH")
             Else
                 MsgBox("Teszt: Nem sikerült a mentés, Páratlan számú feladat. ", vbOKOnly, "MATH")
             End If

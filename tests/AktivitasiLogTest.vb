@@ -60,6 +60,12 @@ Public Class AktivitasiLogTest
                    Dim masodik = Uzenetek(Sub() naplo_ablak.Button2.PerformClick())
                    Assert.Single(masodik)
                    Assert.Contains("Ezen a néven már van egy export elmentve.", masodik(0))
+
+                   ' A class such as 4/b in the name is no file name: the export says it failed.
+                   f.txt_diakneve.Text = "4/b Kovacs"
+                   Dim hiba = Uzenetek(Sub() naplo_ablak.Button2.PerformClick())
+                   Assert.Single(hiba)
+                   Assert.StartsWith("Információs ablak: HIBA:" & vbNewLine & "Nem sikerült az EXPORT mentése.", hiba(0))
                    naplo_ablak.Button1.PerformClick()
                    Assert.False(naplo_ablak.Visible)
                End Sub)

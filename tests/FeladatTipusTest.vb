@@ -45,6 +45,7 @@ Public Class FeladatTipusTest
                    Assert.Equal({"Információs ablak: HIBA:" & vbNewLine & "Nem választottál szorzótáblát."}, uzenet)
                    Assert.True(f.Panel_szorzotabla.Visible)
                    Assert.Equal("Feladat kérése", f.txt_feladat.Text)
+                   Assert.Equal("Feladatok száma: 0", f.txt_feladatszam.Text)
                    f.Panel_szorzotabla.Visible = False
                End Sub)
     End Sub

@@ -70,6 +70,15 @@ Public Class FeladatlapTest
                    Dim masodik = Uzenetek(Sub() lap.Button5.PerformClick())
                    Assert.Single(masodik)
                    Assert.Contains("Ezen a néven már van egy teszt elmentve.", masodik(0))
+
+                   ' Five rows cannot be split into two groups: nothing is saved.
+                   lap.fleet_databaze.Items.RemoveAt(5)
+                   lap.chk_megoldasok_tanar.Checked = True
+                   For Each regi In IO.Directory.GetFiles(".", "Teszt_AB_Tanari*.html")
+                       IO.File.Delete(regi)
+                   Next
+                   Assert.Equal({"MATH: Teszt: Nem sikerült a mentés, Páratlan számú feladat. "}, Uzenetek(Sub() lap.Button5.PerformClick()))
+                   Assert.Empty(IO.Directory.GetFiles(".", "Teszt_AB_Tanari*.html"))
                End Sub)
     End Sub
 

@@ -112,6 +112,12 @@ Public Class FoablakTest
                    Assert.Equal(Convert.ToString(CInt(m.Groups(1).Value) / CInt(m.Groups(2).Value)), f.txt_megoldás.Text)
                    Valaszol(f, f.txt_megoldás.Text.Substring(0, Math.Min(4, f.txt_megoldás.Text.Length)))
                    Assert.Equal("Jó válasz", f.txt_eredmeny.Text)
+                   ' One digit of a quotient of two or more whole digits is a wrong answer.
+                   Do
+                       f.btn_kovetkezo.PerformClick()
+                   Loop While f.txt_megoldás.Text.Split("."c, ","c)(0).Length < 2
+                   Valaszol(f, f.txt_megoldás.Text.Substring(0, 1))
+                   Assert.StartsWith("Rossz válasz", f.txt_eredmeny.Text)
                End Sub)
     End Sub
 
@@ -125,6 +131,10 @@ Public Class FoablakTest
                    Valaszol(f, megoldas.ToLower())
                    Assert.Equal(megoldas, f.válasz_texttbox.Text)
                    Assert.Equal("Jó válasz", f.txt_eredmeny.Text)
+                   ' A text test after it shows the task text, not the picture.
+                   f.HosszúságToolStripMenuItem1.PerformClick()
+                   Assert.True(f.txt_feladat.Visible)
+                   Assert.False(f.pic_feladat.Visible)
                End Sub)
     End Sub
 
