@@ -198,20 +198,9 @@ Partial Public Class Form1
                 'speciális eseteket vizsgálja, osztásnál amikor vagy az hányados vagy a maradék
                 ' The quotient cut short also counts, if it keeps the whole part: for 76.923 the
                 ' answers 76 and 76.92 are right, but 7 or 9 is not.
+                Dim hanyados_eleje As Boolean = txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0))
 
-                If feladat_tipusa = "osztas100t" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
-
-                    teszt_eredmeny = teszt_eredmeny + 1
-
-                    txt_jomegoldas.Text = "Jó megoldások száma: " + Convert.ToString(teszt_eredmeny)
-
-                    txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
-
-                    txt_eredmeny.Text = "Jó válasz"
-
-                End If
-
-                If feladat_tipusa = "osztasketjegyu" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
+                If feladat_tipusa = "osztas100t" And hanyados_eleje = True Then
 
                     teszt_eredmeny = teszt_eredmeny + 1
 
@@ -223,7 +212,7 @@ Partial Public Class Form1
 
                 End If
 
-                If feladat_tipusa = "osztastizedes" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
+                If feladat_tipusa = "osztasketjegyu" And hanyados_eleje = True Then
 
                     teszt_eredmeny = teszt_eredmeny + 1
 
@@ -235,7 +224,19 @@ Partial Public Class Form1
 
                 End If
 
-                If feladat_tipusa = "osztasnegativ-" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) = True And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) = True Then
+                If feladat_tipusa = "osztastizedes" And hanyados_eleje = True Then
+
+                    teszt_eredmeny = teszt_eredmeny + 1
+
+                    txt_jomegoldas.Text = "Jó megoldások száma: " + Convert.ToString(teszt_eredmeny)
+
+                    txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
+
+                    txt_eredmeny.Text = "Jó válasz"
+
+                End If
+
+                If feladat_tipusa = "osztasnegativ-" And hanyados_eleje = True Then
 
                     teszt_eredmeny = teszt_eredmeny + 1
 

@@ -140,7 +140,7 @@ Partial Public Class Form1
                 txt_eredmeny.Text = "Jó válasz"
             End If
 
-            ' The StartsWith checks sit inside this mismatch branch, so one click adds at most 1 to
+            ' The prefix checks sit inside this mismatch branch, so one click adds at most 1 to
             ' teszt_eredmeny.
             If Not válasz_texttbox.Text = txt_megoldás.Text Then
                 txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Red)
@@ -149,26 +149,27 @@ Partial Public Class Form1
                 ' For the division types listed here, an answer also counts when it is the start
                 ' of the solution text and keeps its whole part. For example, against a solution
                 ' "12,5" the answer "12" is also accepted, but "1" or "5" is not.
-                If feladat_tipusa = "osztas100t" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
+                Dim hanyados_eleje As Boolean = txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0))
+                If feladat_tipusa = "osztas100t" And hanyados_eleje Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
                     txt_eredmeny.Text = "Jó válasz"
                 End If
 
-                If feladat_tipusa = "osztasketjegyu" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
+                If feladat_tipusa = "osztasketjegyu" And hanyados_eleje Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
                     txt_eredmeny.Text = "Jó válasz"
                 End If
-                If feladat_tipusa = "osztastizedes" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
+                If feladat_tipusa = "osztastizedes" And hanyados_eleje Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
                     txt_eredmeny.Text = "Jó válasz"
                 End If
-                If feladat_tipusa = "osztasnegativ-" And txt_megoldás.Text.StartsWith(válasz_texttbox.Text) And válasz_texttbox.Text.StartsWith(txt_megoldás.Text.Split("."c, ","c)(0)) Then
+                If feladat_tipusa = "osztasnegativ-" And hanyados_eleje Then
                     teszt_eredmeny += 1
                     txt_jomegoldas.Text = "Jó megoldások száma: " & Convert.ToString(teszt_eredmeny)
                     txt_eredmeny.ForeColor = Color.FromArgb(100, Color.Green)
