@@ -19,7 +19,7 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Test-mode counterpart of megoldas. Button2_Click calls it before comparing, so it must leave
+    ''' Test-mode counterpart of megoldas. btn_ok_Click calls it before comparing, so it must leave
     ''' the expected answer for the current task in txt_megoldás.Text.
     ''' </summary>
     Public Sub teszt_megoldas()
@@ -39,7 +39,7 @@ Partial Public Class Form1
     ''' Next task. Resets the answer box, the result label and the OK button, then draws a new task.
     ''' The solution label is hidden until btn_megoldas is pressed.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_kovetkezo.Click
+    Private Sub btn_kovetkezo_Click(sender As Object, e As EventArgs) Handles btn_kovetkezo.Click
         válasz_texttbox.Clear()
         txt_ezresekrebontas.Visible = False
         ' btn_ok is hidden after each graded answer. Showing it again here allows exactly one
@@ -64,7 +64,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Reveals the solution and the thousands-grouping label, then fills them through megoldas.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btn_megoldas.Click
+    Private Sub btn_megoldas_Click(sender As Object, e As EventArgs) Handles btn_megoldas.Click
         txt_megoldás.Visible = True
         txt_ezresekrebontas.Visible = True
         megoldas()
@@ -115,7 +115,7 @@ Partial Public Class Form1
     ''' Grades one answer. An empty answer only shows a warning. It is not scored and btn_ok stays
     ''' visible.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
+    Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
         If válasz_texttbox.Text = "" Then
 
             MessageBox.Show("Nem válaszoltál a feladatra", "MATH - figyelmeztető",
@@ -177,7 +177,7 @@ Partial Public Class Form1
                 End If
 
             End If
-            ' Hiding btn_ok stops the same task from being graded twice. Button1_Click shows it
+            ' Hiding btn_ok stops the same task from being graded twice. btn_kovetkezo_Click shows it
             ' again.
             btn_ok.Visible = False
             ' Stays 0 if the division below fails.
@@ -810,7 +810,7 @@ Partial Public Class Form1
         feladatok()
     End Sub
 
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         interkativ.Show()
 
     End Sub

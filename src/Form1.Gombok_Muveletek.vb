@@ -54,7 +54,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_kovetkezo.Click
+    Private Sub btn_kovetkezo_Click(sender As Object, e As EventArgs) Handles btn_kovetkezo.Click
 
         válasz_texttbox.Clear()
         txt_ezresekrebontas.Visible = False
@@ -103,7 +103,7 @@ Partial Public Class Form1
     ''' In practice mode, revealing the solution also shows the thousands breakdown, which is hidden
     ''' again when the next task is generated.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btn_megoldas.Click
+    Private Sub btn_megoldas_Click(sender As Object, e As EventArgs) Handles btn_megoldas.Click
 
         txt_megoldás.Visible = True
         txt_ezresekrebontas.Visible = True
@@ -126,7 +126,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub SzorzótáblaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SzorzótáblaTS.Click
+    Private Sub SzorzótáblaTS_Click(sender As Object, e As EventArgs) Handles SzorzótáblaTS.Click
 
     End Sub
 
@@ -151,7 +151,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
+    Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
 
         ' An empty answer only shows a warning and skips scoring. The log update below still runs,
         ' so the last log row receives the empty answer and whatever txt_eredmeny shows at that
@@ -430,10 +430,10 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem17.Click
+    Private Sub ToolStripMenuItem17_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem17.Click
 
-        ' Practice handlers other than the length and times-table ones do not touch txt_feladat or
-        ' pic_feladat visibility, so a picture task chosen earlier stays visible.
+        ' szoveg_alap_gyakorlo shows txt_feladat and hides pic_feladat, so a picture task chosen
+        ' earlier gives way to this one.
         feladat_tipusa = "szorzas_osztas100"
         txt_feladatcim.Text = "Gyakorló: Szorzás 1-100"
         szoveg_alap_gyakorlo()
@@ -441,7 +441,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem40.Click
+    Private Sub ToolStripMenuItem40_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem40.Click
 
         txt_feladat.Visible = True
         pic_feladat.Visible = False
@@ -452,7 +452,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem18.Click
+    Private Sub ToolStripMenuItem18_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem18.Click
 
         feladat_tipusa = "szorzas_osztas100+"
         txt_feladatcim.Text = "Gyakorló: Szorzás 100-1000"
@@ -461,7 +461,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem41.Click
+    Private Sub ToolStripMenuItem41_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem41.Click
 
         txt_feladat.Visible = True
         pic_feladat.Visible = False
@@ -480,7 +480,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem19.Click
+    Private Sub ToolStripMenuItem19_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem19.Click
 
         feladat_tipusa = "szorzas_osztas10_100"
         txt_feladatcim.Text = "Gyakorló: Szorzás 10/100/1000"
@@ -489,7 +489,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem42.Click
+    Private Sub ToolStripMenuItem42_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem42.Click
 
         txt_feladat.Visible = True
         pic_feladat.Visible = False
@@ -961,7 +961,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Kicsi110ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles gyszorzotabla_kicsi.Click
+    Private Sub gyszorzotabla_kicsi_Click(sender As Object, e As EventArgs) Handles gyszorzotabla_kicsi.Click
 
         txt_feladat.Visible = True
         pic_feladat.Visible = False

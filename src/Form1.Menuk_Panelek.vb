@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' string; only the title and the setup call differ. Items that force txt_feladat visible and
     ''' pic_feladat hidden undo whatever a previous picture kind left showing.
     ''' </summary>
-    Private Sub Nagy1020ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles szorzotabla_nagy.Click
+    Private Sub szorzotabla_nagy_Click(sender As Object, e As EventArgs) Handles szorzotabla_nagy.Click
         txt_feladat.Visible = True
         pic_feladat.Visible = False
 
@@ -16,7 +16,7 @@ Partial Public Class Form1
         szoveg_alap_gyakorlo()
         feladatok()
     End Sub
-    Private Sub Vegyes120ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles szorzotabla_vegyes.Click
+    Private Sub szorzotabla_vegyes_Click(sender As Object, e As EventArgs) Handles szorzotabla_vegyes.Click
         txt_feladat.Visible = True
         pic_feladat.Visible = False
 
@@ -38,7 +38,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Show opens the window modeless, so the main form stays usable while it is open.
     ''' </summary>
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         interkativ.Show()
     End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The custom-range kinds do not call feladatok(). They open Panel_sajat, and tasks come only
-    ''' from Button2_Click_1 once its checks pass. Addition, subtraction and multiplication all use
+    ''' from Button2_Click once its checks pass. Addition, subtraction and multiplication all use
     ''' the same "_sajat" kind, so the title text is the only thing that tells them apart.
     ''' </summary>
     Private Sub SajátFeltételekAlapjánToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SajátFeltételekAlapjánToolStripMenuItem.Click
@@ -428,7 +428,7 @@ Partial Public Class Form1
     ''' message box, so a student with several mistakes sees them one after another. hiba only
     ''' records that at least one check failed.
     ''' </summary>
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim hiba As Integer = 0
         ' Empty fields, and a maximum typed as exactly the text 0, are caught here before any
         ' parsing. Or evaluates all three tests, which is harmless because none of them can throw.
@@ -703,7 +703,7 @@ Partial Public Class Form1
         szoveges_feladat_nullazo()
     End Sub
 
-    Private Sub Panel1_Paint(sender As Object, e As PaintEventArgs) Handles Panel_szorzotabla.Paint
+    Private Sub Panel_szorzotabla_Paint(sender As Object, e As PaintEventArgs) Handles Panel_szorzotabla.Paint
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

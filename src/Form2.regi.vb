@@ -5,8 +5,8 @@
 ''' </summary>
 Public Class Form2
     'adatok kézi importállása egyessével
-    Sub Button3_Click(sender As Object, e As EventArgs) Handles btn_egyesevel.Click
-        ' Manual picking happens on Form1 through this button. Button3_Click_1 hides it again, so
+    Sub btn_egyesevel_Click(sender As Object, e As EventArgs) Handles btn_egyesevel.Click
+        ' Manual picking happens on Form1 through this button. Button3_Click hides it again, so
         ' these two handlers must stay paired.
         Form1.btn_adatokimportallasa.Visible = True
     End Sub
@@ -36,7 +36,7 @@ Public Class Form2
     ''' <summary>
     ''' Ends the manual picking started by btn_egyesevel.
     ''' </summary>
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         'importállás kikapcsolása
         Form1.btn_adatokimportallasa.Visible = False
     End Sub

@@ -8,7 +8,7 @@ Public Class teszt_nyomtatas
     ''' This handles btn_egyesevel, despite its name. It shows Form1's import button so tasks can be
     ''' picked one by one. Button3 hides it again.
     ''' </summary>
-    Public Sub Button3_Click(sender As Object, e As EventArgs) Handles btn_egyesevel.Click
+    Public Sub btn_egyesevel_Click(sender As Object, e As EventArgs) Handles btn_egyesevel.Click
         Form1.btn_adatokimportallasa.Visible = True
 
 
@@ -38,7 +38,7 @@ Public Class teszt_nyomtatas
         End Try
     End Sub
 
-    Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Ends manual selection by hiding Form1's import button again.
         Form1.btn_adatokimportallasa.Visible = False
     End Sub
