@@ -112,29 +112,29 @@ Partial Public Class Form1
         ' Exactly one of these two blocks runs, so each call adds one row: test mode logs it as in
         ' progress, practice mode logs it as practice.
         If Panel_teszt.Visible = True Then
-            Dim tetsz(0 To 6) As String
+            Dim teszt_sor(0 To 6) As String
             ' Count is read before the Add, so rows are numbered from 1 upward.
-            tetsz(0) = (aktivitasi_log.aktvitas_databaze.Items.Count + 1)
-            tetsz(1) = txt_feladat.Text
-            tetsz(2) = ("meg dolgozik")
-            tetsz(3) = ("meg dolgozik")
-            tetsz(4) = (txt_ido.Text)
-            tetsz(5) = ("meg dolgozik")
-            tetsz(6) = txt_feladatcim.Text
-            Dim lvi = New ListViewItem(tetsz)
+            teszt_sor(0) = (aktivitasi_log.aktvitas_databaze.Items.Count + 1)
+            teszt_sor(1) = txt_feladat.Text
+            teszt_sor(2) = ("meg dolgozik")
+            teszt_sor(3) = ("meg dolgozik")
+            teszt_sor(4) = (txt_ido.Text)
+            teszt_sor(5) = ("meg dolgozik")
+            teszt_sor(6) = txt_feladatcim.Text
+            Dim lvi = New ListViewItem(teszt_sor)
             aktivitasi_log.aktvitas_databaze.Items.Add(lvi)
         End If
 
         If Panel_teszt.Visible = False Then
-            Dim gyak_tetsz(0 To 6) As String
-            gyak_tetsz(0) = (aktivitasi_log.aktvitas_databaze.Items.Count + 1)
-            gyak_tetsz(1) = txt_feladat.Text
-            gyak_tetsz(2) = ("Gyakorlat")
-            gyak_tetsz(3) = ("-")
-            gyak_tetsz(4) = (txt_ido.Text)
-            gyak_tetsz(5) = "-"
-            gyak_tetsz(6) = txt_feladatcim.Text
-            Dim lvi = New ListViewItem(gyak_tetsz)
+            Dim gyak_sor(0 To 6) As String
+            gyak_sor(0) = (aktivitasi_log.aktvitas_databaze.Items.Count + 1)
+            gyak_sor(1) = txt_feladat.Text
+            gyak_sor(2) = ("Gyakorlat")
+            gyak_sor(3) = ("-")
+            gyak_sor(4) = (txt_ido.Text)
+            gyak_sor(5) = "-"
+            gyak_sor(6) = txt_feladatcim.Text
+            Dim lvi = New ListViewItem(gyak_sor)
             aktivitasi_log.aktvitas_databaze.Items.Add(lvi)
 
         End If

@@ -744,11 +744,11 @@ Partial Public Class Form1
     ''' is "4".
     ''' </summary>
     Private Sub btn_adatokimportallasa_Click(sender As Object, e As EventArgs) Handles btn_adatokimportallasa.Click
-        Dim lvw As New ListViewItem(CStr(Form2.fleet_databaze.Items.Count + 1))
+        Dim lvw As New ListViewItem(CStr(Form2.feladat_databaze.Items.Count + 1))
         lvw.SubItems.Add(txt_feladat.Text)
         lvw.SubItems.Add(txt_megoldás.Text)
         lvw.SubItems.Add(txt_ezresekrebontas.Text)
-        Form2.fleet_databaze.Items.Add(lvw)
+        Form2.feladat_databaze.Items.Add(lvw)
     End Sub
 
     Private Sub Kicsi110ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Kicsi110ToolStripMenuItem.Click

@@ -926,12 +926,12 @@ Partial Public Class Form1
 
             ' The first column numbers rows from 1 as Count + 1, which stays sequential only while
             ' rows are only ever appended.
-            Dim listviewitem As New ListViewItem(CStr(teszt_nyomtatas.fleet_databaze.Items.Count + 1))
+            Dim listviewitem As New ListViewItem(CStr(teszt_nyomtatas.feladat_databaze.Items.Count + 1))
             listviewitem.SubItems.Add(txt_feladat.Text)
             listviewitem.SubItems.Add(txt_megoldás.Text)
             listviewitem.SubItems.Add(txt_ezresekrebontas.Text)
 
-            teszt_nyomtatas.fleet_databaze.Items.Add(listviewitem)
+            teszt_nyomtatas.feladat_databaze.Items.Add(listviewitem)
 
         End If
 
@@ -939,23 +939,23 @@ Partial Public Class Form1
         ' word-problem text adds two rows.
         If pic_feladat.Visible = True Then
 
-            Dim listviewitem As New ListViewItem(CStr(teszt_nyomtatas.fleet_databaze.Items.Count + 1))
+            Dim listviewitem As New ListViewItem(CStr(teszt_nyomtatas.feladat_databaze.Items.Count + 1))
             listviewitem.SubItems.Add(txt_mi_vana_kepen.Text)
             listviewitem.SubItems.Add(txt_megoldás.Text)
             listviewitem.SubItems.Add(txt_ezresekrebontas.Text)
 
-            teszt_nyomtatas.fleet_databaze.Items.Add(listviewitem)
+            teszt_nyomtatas.feladat_databaze.Items.Add(listviewitem)
 
         End If
 
         If Not (txt_szovegesfeladat.Text = "") Then
 
-            Dim listviewitem As New ListViewItem(CStr(teszt_nyomtatas.fleet_databaze.Items.Count + 1))
+            Dim listviewitem As New ListViewItem(CStr(teszt_nyomtatas.feladat_databaze.Items.Count + 1))
             listviewitem.SubItems.Add(txt_szovegesfeladat.Text)
             listviewitem.SubItems.Add(txt_megoldás.Text)
             listviewitem.SubItems.Add(txt_ezresekrebontas.Text)
 
-            teszt_nyomtatas.fleet_databaze.Items.Add(listviewitem)
+            teszt_nyomtatas.feladat_databaze.Items.Add(listviewitem)
 
         End If
 

@@ -29,7 +29,7 @@ Partial Class Form2
         Me.Label4 = New System.Windows.Forms.Label()
         Me.chk_megoldasok_tanar = New System.Windows.Forms.CheckBox()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.fleet_databaze = New System.Windows.Forms.ListView()
+        Me.feladat_databaze = New System.Windows.Forms.ListView()
         Me.ColumnHeader9 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader10 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
@@ -131,23 +131,23 @@ Partial Class Form2
         Me.Button2.Text = "Új feladatlap"
         Me.Button2.UseVisualStyleBackColor = True
         '
-        'fleet_databaze
+        'feladat_databaze
         '
-        Me.fleet_databaze.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.feladat_databaze.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.fleet_databaze.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.fleet_databaze.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader1, Me.ColumnHeader2})
-        Me.fleet_databaze.ContextMenuStrip = Me.ContextMenuStrip1
-        Me.fleet_databaze.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.fleet_databaze.FullRowSelect = True
-        Me.fleet_databaze.GridLines = True
-        Me.fleet_databaze.Location = New System.Drawing.Point(356, 17)
-        Me.fleet_databaze.Name = "fleet_databaze"
-        Me.fleet_databaze.Size = New System.Drawing.Size(663, 571)
-        Me.fleet_databaze.TabIndex = 21
-        Me.fleet_databaze.UseCompatibleStateImageBehavior = False
-        Me.fleet_databaze.View = System.Windows.Forms.View.Details
+        Me.feladat_databaze.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.feladat_databaze.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader1, Me.ColumnHeader2})
+        Me.feladat_databaze.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.feladat_databaze.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.feladat_databaze.FullRowSelect = True
+        Me.feladat_databaze.GridLines = True
+        Me.feladat_databaze.Location = New System.Drawing.Point(356, 17)
+        Me.feladat_databaze.Name = "feladat_databaze"
+        Me.feladat_databaze.Size = New System.Drawing.Size(663, 571)
+        Me.feladat_databaze.TabIndex = 21
+        Me.feladat_databaze.UseCompatibleStateImageBehavior = False
+        Me.feladat_databaze.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader9
         '
@@ -453,7 +453,7 @@ Partial Class Form2
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.txt_sajatcim)
-        Me.Controls.Add(Me.fleet_databaze)
+        Me.Controls.Add(Me.feladat_databaze)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Label8)
@@ -497,7 +497,7 @@ Partial Class Form2
     Friend WithEvents Label4 As Label
     Friend WithEvents chk_megoldasok_tanar As CheckBox
     Friend WithEvents Button2 As Button
-    Friend WithEvents fleet_databaze As ListView
+    Friend WithEvents feladat_databaze As ListView
     Friend WithEvents ColumnHeader9 As ColumnHeader
     Friend WithEvents ColumnHeader10 As ColumnHeader
     Friend WithEvents btn_egyesevel As Button

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Builds the worksheet table in fleet_databaze and exports it as HTML. Every row has four columns:
+''' Builds the worksheet table in feladat_databaze and exports it as HTML. Every row has four columns:
 ''' 0 is the row number, 1 the task (or an image path for picture tasks), 2 the solution and 3 the
 ''' note. The export reads all four by index, so each row must keep that shape.
 ''' </summary>
@@ -28,7 +28,7 @@ Public Class Form2
             ' Only the first selected row is removed. With no selection, SelectedIndices(0) throws
             ' and the empty Catch leaves the table unchanged. Row numbers are set when a row is
             ' added, so removing a row does not renumber the others.
-            fleet_databaze.Items.RemoveAt(fleet_databaze.SelectedIndices(0))
+            feladat_databaze.Items.RemoveAt(feladat_databaze.SelectedIndices(0))
         Catch ex As Exception
         End Try
     End Sub
@@ -67,7 +67,7 @@ Public Class Form2
                     Form1.btn_kovetkezo.PerformClick()
                     ' The row number is one more than the current row count, so numbering
                     ' continues after rows that are already in the table.
-                    Dim megoldas As New ListViewItem(fleet_databaze.Items.Count + 1)
+                    Dim megoldas As New ListViewItem(feladat_databaze.Items.Count + 1)
                     ' In picture mode, column 1 takes txt_mi_vana_kepen. The export writes that
                     ' column as the img source, so the value must be usable as an image path.
                     megoldas.SubItems.Add(Form1.txt_mi_vana_kepen.Text)
@@ -75,7 +75,7 @@ Public Class Form2
                     megoldas.SubItems.Add(Form1.txt_ezresekrebontas.Text)
                     ' The click on btn_kovetkezo comes before these reads, so each row takes
                     ' Form1's fields as they stand after that click.
-                    fleet_databaze.Items.Add(megoldas)
+                    feladat_databaze.Items.Add(megoldas)
                 Next
             Catch ex As Exception
             End Try
@@ -104,13 +104,13 @@ Public Class Form2
                     'kiválasztott feladat típust, növekvő számban teszteli másik válogatások között.
                     Form1.btn_kovetkezo.PerformClick()
                     ' Numbering continues from the current row count, as in the picture branch.
-                    Dim megoldas As New ListViewItem(fleet_databaze.Items.Count + 1)
+                    Dim megoldas As New ListViewItem(feladat_databaze.Items.Count + 1)
                     megoldas.SubItems.Add(Form1.txt_feladat.Text)
                     megoldas.SubItems.Add(Form1.txt_megoldás.Text)
                     ' The note column is filled from txt_ezresekrebontas. The export shows it
                     ' under Megjegyzés.
                     megoldas.SubItems.Add(Form1.txt_ezresekrebontas.Text)
-                    fleet_databaze.Items.Add(megoldas)
+                    feladat_databaze.Items.Add(megoldas)
                 Next
             Catch ex As Exception
             End Try
@@ -124,7 +124,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         'feladatlap kiürítése gombbal új üres feladat táblázat létrehozása
-        fleet_databaze.Items.Clear()
+        feladat_databaze.Items.Clear()
     End Sub
 
     ''' <summary>
@@ -165,92 +165,92 @@ Public Class Form2
 
                     ' The RichTextBox is used only as a text buffer. Its text is written out as
                     ' plain text by SaveFile.
-                    Dim c3 As New RichTextBox
-                    c3.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" + vbNewLine)
-                    c3.AppendText("<style>" + vbNewLine)
-                    c3.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" + vbNewLine)
-                    c3.AppendText(".tabs li {	display: block;font-size:24px;}" + vbNewLine)
-                    c3.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" + vbNewLine)
-                    c3.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " + vbNewLine)
-                    c3.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" + vbNewLine)
-                    c3.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" + vbNewLine)
-                    c3.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" + vbNewLine)
-                    c3.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" + vbNewLine)
-                    c3.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" + vbNewLine)
-                    c3.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" + vbNewLine)
-                    c3.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" + vbNewLine)
-                    c3.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" + vbNewLine)
-                    c3.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
-                    c3.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" + vbNewLine)
-                    c3.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" + vbNewLine)
-                    c3.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" + vbNewLine)
-                    c3.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
-                    c3.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" + vbNewLine)
-                    c3.AppendText("</style></HEAD><body>" + vbNewLine)
-                    c3.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" + vbNewLine)
+                    Dim rtb As New RichTextBox
+                    rtb.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" + vbNewLine)
+                    rtb.AppendText("<style>" + vbNewLine)
+                    rtb.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" + vbNewLine)
+                    rtb.AppendText(".tabs li {	display: block;font-size:24px;}" + vbNewLine)
+                    rtb.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" + vbNewLine)
+                    rtb.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " + vbNewLine)
+                    rtb.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" + vbNewLine)
+                    rtb.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" + vbNewLine)
+                    rtb.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" + vbNewLine)
+                    rtb.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" + vbNewLine)
+                    rtb.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" + vbNewLine)
+                    rtb.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" + vbNewLine)
+                    rtb.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" + vbNewLine)
+                    rtb.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" + vbNewLine)
+                    rtb.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
+                    rtb.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" + vbNewLine)
+                    rtb.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" + vbNewLine)
+                    rtb.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" + vbNewLine)
+                    rtb.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
+                    rtb.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" + vbNewLine)
+                    rtb.AppendText("</style></HEAD><body>" + vbNewLine)
+                    rtb.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" + vbNewLine)
                     ' txt_felmerocim is the title set through Button1_Click. It is inserted into
                     ' the page as it stands.
-                    c3.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " + txt_felmerocim.Text + "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" + DateTime.Now.ToString("yyyy.MM.dd - HH:mm:ss") + "</FONT> </div></div>" + vbNewLine)
-                    c3.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" + vbNewLine)
-                    c3.AppendText("				</div> " + vbNewLine)
+                    rtb.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " + txt_felmerocim.Text + "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" + DateTime.Now.ToString("yyyy.MM.dd - HH:mm:ss") + "</FONT> </div></div>" + vbNewLine)
+                    rtb.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" + vbNewLine)
+                    rtb.AppendText("				</div> " + vbNewLine)
 
                     If chk_megoldasok_tanar.Checked = True Then
                         If chk_Acsoport.Checked = True Then
-                            c3.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("<TD>Megoldások</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
+                            rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("<TD>Megoldások</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
                             ' Count is never below zero, so the loop body alone decides what
                             ' happens. With an empty table, the loop runs zero times and only the
                             ' header is written.
-                            If fleet_databaze.Items.Count > -1 Then
-                                For i = 0 To fleet_databaze.Items.Count - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(1).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(2).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(3).Text + "</TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                            If feladat_databaze.Items.Count > -1 Then
+                                For i = 0 To feladat_databaze.Items.Count - 1
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(1).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(2).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(3).Text + "</TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
                         'Mentés ha a/b csoport lett kiválasztva:
                         If chk_ABcsoport.Checked = True Then
-                            c3.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("<TD>Megoldások</TD >")
-                            c3.AppendText("<TD>Megjegyzés</TD >")
-                            c3.AppendText("<TD ></TD >")
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>B csoport</TD >")
-                            c3.AppendText("<TD>Megoldások</TD >")
-                            c3.AppendText("<TD>Megjegyzés</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
+                            rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("<TD>Megoldások</TD >")
+                            rtb.AppendText("<TD>Megjegyzés</TD >")
+                            rtb.AppendText("<TD ></TD >")
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>B csoport</TD >")
+                            rtb.AppendText("<TD>Megoldások</TD >")
+                            rtb.AppendText("<TD>Megjegyzés</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
                             ' Half the rows, rounded up. With 8 rows this gives 4, so row i of
                             ' group A is placed beside row i + 4 of group B. The layout relies on
                             ' the first half of the rows being A and the second half being B,
                             ' which the doubled count in Button4_Click produces. An odd count has
                             ' no B row for the last A row, and the export ends in the Catch.
-                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                            If fleet_databaze.Items.Count > -1 Then
+                            Dim osszlist As Integer = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                            If feladat_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(1).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(2).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(3).Text + "</TD >")
-                                    c3.AppendText("<TD ></TD >")
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(1).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(2).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(3).Text + "</TD >")
+                                    rtb.AppendText("<TD ></TD >")
                                     ' The B cell takes its number from the A row, so both groups
                                     ' are numbered from the same sequence.
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
                                     ' Only columns 1 to 3 come from the B half. The number column
                                     ' comes from the A half.
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i + osszlist).SubItems(1).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i + osszlist).SubItems(2).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i + osszlist).SubItems(3).Text + "</TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i + osszlist).SubItems(1).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i + osszlist).SubItems(2).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i + osszlist).SubItems(3).Text + "</TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
@@ -259,61 +259,61 @@ Public Class Form2
                     If chk_megoldasok_tanar.Checked = False Then
 
                         If chk_Acsoport.Checked = True Then
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
-                            If fleet_databaze.Items.Count > -1 Then
-                                For i = 0 To fleet_databaze.Items.Count - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(1).Text + "</TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
+                            If feladat_databaze.Items.Count > -1 Then
+                                For i = 0 To feladat_databaze.Items.Count - 1
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(1).Text + "</TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
                         'Mentés ha a/b csoport lett kiválasztva:
                         If chk_ABcsoport.Checked = True Then
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("<TD ></TD >")
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>B csoport</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("<TD ></TD >")
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>B csoport</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
                             ' Same pairing as the teacher table: with 6 rows, row i is paired with
                             ' row i + 3.
-                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                            If fleet_databaze.Items.Count > -1 Then
+                            Dim osszlist As Integer = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                            If feladat_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(1).Text + "</TD >")
-                                    c3.AppendText("<TD ></TD >")
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i + osszlist).SubItems(1).Text + "</TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(1).Text + "</TD >")
+                                    rtb.AppendText("<TD ></TD >")
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i + osszlist).SubItems(1).Text + "</TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
                     End If
 
                     ' Closes the table and the wrapper elements opened in the page head section.
-                    c3.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" + vbNewLine)
-                    c3.AppendText("" + vbNewLine)
+                    rtb.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" + vbNewLine)
+                    rtb.AppendText("" + vbNewLine)
                     ' Exactly one of the four SaveFile calls runs, because one group checkbox is
                     ' always checked. Each name is rebuilt from the clock at this point.
                     If chk_megoldasok_tanar.Checked = True Then
                         If chk_Acsoport.Checked = True Then
-                            c3.SaveFile("Teszt_A_Tanari_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                            rtb.SaveFile("Teszt_A_Tanari_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                         End If
-                        If chk_ABcsoport.Checked = True Then c3.SaveFile("Teszt_AB_Tanari" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                        If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_Tanari" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                     End If
                     If chk_megoldasok_tanar.Checked = False Then
                         If chk_Acsoport.Checked = True Then
-                            c3.SaveFile("Teszt_A_diak_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                            rtb.SaveFile("Teszt_A_diak_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                         End If
-                        If chk_ABcsoport.Checked = True Then c3.SaveFile("Teszt_AB_diak" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                        If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_diak" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                     End If
-                    c3.Dispose()
+                    rtb.Dispose()
                 End If
             End If
 
@@ -325,85 +325,85 @@ Public Class Form2
                     Exit Sub
                 Else
 
-                    Dim c3 As New RichTextBox
-                    c3.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" + vbNewLine)
-                    c3.AppendText("<style>" + vbNewLine)
-                    c3.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" + vbNewLine)
-                    c3.AppendText(".tabs li {	display: block;font-size:24px;}" + vbNewLine)
-                    c3.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" + vbNewLine)
-                    c3.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " + vbNewLine)
-                    c3.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" + vbNewLine)
-                    c3.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" + vbNewLine)
-                    c3.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" + vbNewLine)
-                    c3.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" + vbNewLine)
-                    c3.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" + vbNewLine)
-                    c3.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" + vbNewLine)
-                    c3.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" + vbNewLine)
-                    c3.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" + vbNewLine)
-                    c3.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
-                    c3.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" + vbNewLine)
-                    c3.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" + vbNewLine)
-                    c3.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" + vbNewLine)
-                    c3.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
-                    c3.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" + vbNewLine)
-                    c3.AppendText("</style></HEAD><body>" + vbNewLine)
-                    c3.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" + vbNewLine)
-                    c3.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " + txt_felmerocim.Text + "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" + DateTime.Now.ToString("yyyy.MM.dd - HH:mm:ss") + "</FONT> </div></div>" + vbNewLine)
-                    c3.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" + vbNewLine)
-                    c3.AppendText("				</div> " + vbNewLine)
+                    Dim rtb As New RichTextBox
+                    rtb.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" + vbNewLine)
+                    rtb.AppendText("<style>" + vbNewLine)
+                    rtb.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" + vbNewLine)
+                    rtb.AppendText(".tabs li {	display: block;font-size:24px;}" + vbNewLine)
+                    rtb.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" + vbNewLine)
+                    rtb.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " + vbNewLine)
+                    rtb.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" + vbNewLine)
+                    rtb.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" + vbNewLine)
+                    rtb.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" + vbNewLine)
+                    rtb.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" + vbNewLine)
+                    rtb.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" + vbNewLine)
+                    rtb.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" + vbNewLine)
+                    rtb.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" + vbNewLine)
+                    rtb.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" + vbNewLine)
+                    rtb.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
+                    rtb.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" + vbNewLine)
+                    rtb.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" + vbNewLine)
+                    rtb.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" + vbNewLine)
+                    rtb.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" + vbNewLine)
+                    rtb.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" + vbNewLine)
+                    rtb.AppendText("</style></HEAD><body>" + vbNewLine)
+                    rtb.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" + vbNewLine)
+                    rtb.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " + txt_felmerocim.Text + "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" + DateTime.Now.ToString("yyyy.MM.dd - HH:mm:ss") + "</FONT> </div></div>" + vbNewLine)
+                    rtb.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" + vbNewLine)
+                    rtb.AppendText("				</div> " + vbNewLine)
 
                     If chk_megoldasok_tanar.Checked = True Then
 
                         If chk_Acsoport.Checked = True Then
-                            c3.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("<TD>Megoldások</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
-                            If fleet_databaze.Items.Count > -1 Then
-                                For i = 0 To fleet_databaze.Items.Count - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
+                            rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("<TD>Megoldások</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
+                            If feladat_databaze.Items.Count > -1 Then
+                                For i = 0 To feladat_databaze.Items.Count - 1
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
                                     ' Column 1 holds the value copied from txt_mi_vana_kepen at
                                     ' import. It becomes the image source attribute as it stands.
-                                    c3.AppendText("<TD><img src=" + fleet_databaze.Items(i).SubItems(1).Text + "></TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(2).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(3).Text + "</TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                                    rtb.AppendText("<TD><img src=" + feladat_databaze.Items(i).SubItems(1).Text + "></TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(2).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(3).Text + "</TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
                         'Mentés ha a/b csoport lett kiválasztva - ************* KÉP feladatokhoz:
                         If chk_ABcsoport.Checked = True Then
-                            c3.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("<TD>Megoldások</TD >")
-                            c3.AppendText("<TD>Megjegyzés</TD >")
-                            c3.AppendText("<TD ></TD >")
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>B csoport</TD >")
-                            c3.AppendText("<TD>Megoldások</TD >")
-                            c3.AppendText("<TD>Megjegyzés</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
+                            rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " + vbNewLine)
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("<TD>Megoldások</TD >")
+                            rtb.AppendText("<TD>Megjegyzés</TD >")
+                            rtb.AppendText("<TD ></TD >")
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>B csoport</TD >")
+                            rtb.AppendText("<TD>Megoldások</TD >")
+                            rtb.AppendText("<TD>Megjegyzés</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
                             ' Same half split as the calculation export: the first half of the
                             ' rows is A and the second half is B.
-                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                            If fleet_databaze.Items.Count > -1 Then
+                            Dim osszlist As Integer = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                            If feladat_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD><img src=" + fleet_databaze.Items(i).SubItems(1).Text + "></TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(2).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i).SubItems(3).Text + "</TD >")
-                                    c3.AppendText("<TD ></TD >")
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD><img src=" + feladat_databaze.Items(i).SubItems(1).Text + "></TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(2).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i).SubItems(3).Text + "</TD >")
+                                    rtb.AppendText("<TD ></TD >")
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
                                     ' The B image comes from the second half of the table. The
                                     ' number beside it comes from the A row.
-                                    c3.AppendText("<TD><img src=" + fleet_databaze.Items(i + osszlist).SubItems(1).Text + "></TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i + osszlist).SubItems(2).Text + "</TD >")
-                                    c3.AppendText("<TD>" + fleet_databaze.Items(i + osszlist).SubItems(3).Text + "</TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                                    rtb.AppendText("<TD><img src=" + feladat_databaze.Items(i + osszlist).SubItems(1).Text + "></TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i + osszlist).SubItems(2).Text + "</TD >")
+                                    rtb.AppendText("<TD>" + feladat_databaze.Items(i + osszlist).SubItems(3).Text + "</TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
@@ -412,61 +412,61 @@ Public Class Form2
                     If chk_megoldasok_tanar.Checked = False Then
 
                         If chk_Acsoport.Checked = True Then
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
-                            If fleet_databaze.Items.Count > -1 Then
-                                For i = 0 To fleet_databaze.Items.Count - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
+                            If feladat_databaze.Items.Count > -1 Then
+                                For i = 0 To feladat_databaze.Items.Count - 1
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
                                     ' The student picture version shows only the number and the
                                     ' image, without solutions.
-                                    c3.AppendText("<TD><img src=" + fleet_databaze.Items(i).SubItems(1).Text + "></TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                                    rtb.AppendText("<TD><img src=" + feladat_databaze.Items(i).SubItems(1).Text + "></TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
                         'Mentés ha a/b csoport lett kiválasztva:
                         If chk_ABcsoport.Checked = True Then
-                            c3.AppendText("				<table class=mail><tbody> " + vbNewLine)
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>A csoport</TD >")
-                            c3.AppendText("<TD ></TD >")
-                            c3.AppendText("<TD width=50></TD >")
-                            c3.AppendText("<TD>B csoport</TD >")
-                            c3.AppendText("</Tr></Tr>" + vbNewLine)
+                            rtb.AppendText("				<table class=mail><tbody> " + vbNewLine)
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>A csoport</TD >")
+                            rtb.AppendText("<TD ></TD >")
+                            rtb.AppendText("<TD width=50></TD >")
+                            rtb.AppendText("<TD>B csoport</TD >")
+                            rtb.AppendText("</Tr></Tr>" + vbNewLine)
                             ' With 10 rows this gives 5, so row i is paired with row i + 5.
-                            Dim osszlist As Integer = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                            If fleet_databaze.Items.Count > -1 Then
+                            Dim osszlist As Integer = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                            If feladat_databaze.Items.Count > -1 Then
                                 For i = 0 To osszlist - 1
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD><img src=" + fleet_databaze.Items(i).SubItems(1).Text + "></TD >")
-                                    c3.AppendText("<TD ></TD >")
-                                    c3.AppendText("<TD width=50>" + fleet_databaze.Items(i).SubItems(0).Text + "</TD >")
-                                    c3.AppendText("<TD><img src=" + fleet_databaze.Items(i + osszlist).SubItems(1).Text + "></TD >")
-                                    c3.AppendText("</Tr></Tr>" + vbNewLine)
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD><img src=" + feladat_databaze.Items(i).SubItems(1).Text + "></TD >")
+                                    rtb.AppendText("<TD ></TD >")
+                                    rtb.AppendText("<TD width=50>" + feladat_databaze.Items(i).SubItems(0).Text + "</TD >")
+                                    rtb.AppendText("<TD><img src=" + feladat_databaze.Items(i + osszlist).SubItems(1).Text + "></TD >")
+                                    rtb.AppendText("</Tr></Tr>" + vbNewLine)
                                 Next
                             End If
                         End If
                     End If
 
-                    c3.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" + vbNewLine)
-                    c3.AppendText("" + vbNewLine)
+                    rtb.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" + vbNewLine)
+                    rtb.AppendText("" + vbNewLine)
                     ' The file names here must match the fileName checked at the start of this
                     ' method.
                     If chk_megoldasok_tanar.Checked = True Then
                         If chk_Acsoport.Checked = True Then
-                            c3.SaveFile("Teszt_A_Tanari_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                            rtb.SaveFile("Teszt_A_Tanari_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                         End If
-                        If chk_ABcsoport.Checked = True Then c3.SaveFile("Teszt_AB_Tanari" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                        If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_Tanari" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                     End If
                     If chk_megoldasok_tanar.Checked = False Then
                         If chk_Acsoport.Checked = True Then
-                            c3.SaveFile("Teszt_A_diak_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                            rtb.SaveFile("Teszt_A_diak_" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                         End If
-                        If chk_ABcsoport.Checked = True Then c3.SaveFile("Teszt_AB_diak" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
+                        If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_diak" + DateTime.Now.ToString("yyyyMMdd_HHmm") + ".html", RichTextBoxStreamType.PlainText)
                     End If
-                    c3.Dispose()
+                    rtb.Dispose()
                 End If
             End If
 

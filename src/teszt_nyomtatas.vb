@@ -1,5 +1,5 @@
 ''' <summary>
-''' Worksheet builder form. It fills fleet_databaze with tasks generated on Form1 and exports them
+''' Worksheet builder form. It fills feladat_databaze with tasks generated on Form1 and exports them
 ''' as HTML. The columns are, in order: number, task, solution, remark. The export code reads them
 ''' by index, so the column order must not change.
 ''' </summary>
@@ -32,7 +32,7 @@ Public Class teszt_nyomtatas
             ' Only the first selected row is removed, and the numbers of the remaining rows stay
             ' as they are. With nothing selected, SelectedIndices.Item(0) throws and the empty
             ' Catch ignores the click.
-            fleet_databaze.Items.RemoveAt(fleet_databaze.SelectedIndices.Item(0))
+            feladat_databaze.Items.RemoveAt(feladat_databaze.SelectedIndices.Item(0))
         Catch ex As Exception
 
         End Try
@@ -61,11 +61,11 @@ Public Class teszt_nyomtatas
                     ' The number is the current row count plus 1, so new rows continue after the
                     ' existing ones. After a removal the numbers have a gap until Sorszámozás
                     ' javítása is used.
-                    Dim item As New ListViewItem(fleet_databaze.Items.Count + 1)
+                    Dim item As New ListViewItem(feladat_databaze.Items.Count + 1)
                     item.SubItems.Add(Form1.txt_mi_vana_kepen.Text)
                     item.SubItems.Add(Form1.txt_megoldás.Text)
                     item.SubItems.Add(Form1.txt_ezresekrebontas.Text)
-                    fleet_databaze.Items.Add(item)
+                    feladat_databaze.Items.Add(item)
                 Next
             Catch ex As Exception
             End Try
@@ -89,11 +89,11 @@ Public Class teszt_nyomtatas
                 If chk_ABcsoport.Checked Then darab = darab * 2
                 For i = 1 To darab
                     Form1.btn_kovetkezo.PerformClick()
-                    Dim item As New ListViewItem(fleet_databaze.Items.Count + 1)
+                    Dim item As New ListViewItem(feladat_databaze.Items.Count + 1)
                     item.SubItems.Add(Form1.txt_szovegesfeladat.Text)
                     item.SubItems.Add(Form1.txt_megoldás.Text)
                     item.SubItems.Add(Form1.txt_ezresekrebontas.Text)
-                    fleet_databaze.Items.Add(item)
+                    feladat_databaze.Items.Add(item)
                 Next
             Catch ex As Exception
             End Try
@@ -112,11 +112,11 @@ Public Class teszt_nyomtatas
 
                 For i = 1 To darab
                     Form1.btn_kovetkezo.PerformClick()
-                    Dim item As New ListViewItem(fleet_databaze.Items.Count + 1)
+                    Dim item As New ListViewItem(feladat_databaze.Items.Count + 1)
                     item.SubItems.Add(Form1.txt_feladat.Text)
                     item.SubItems.Add(Form1.txt_megoldás.Text)
                     item.SubItems.Add(Form1.txt_ezresekrebontas.Text)
-                    fleet_databaze.Items.Add(item)
+                    feladat_databaze.Items.Add(item)
                 Next
             Catch ex As Exception
             End Try
@@ -130,7 +130,7 @@ Public Class teszt_nyomtatas
     ''' 1.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        fleet_databaze.Items.Clear()
+        feladat_databaze.Items.Clear()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
@@ -159,58 +159,58 @@ Public Class teszt_nyomtatas
 
                 ' The RichTextBox only collects text. SaveFile with PlainText writes that text out
                 ' as the .html file.
-                Dim Mynewrequest As New RichTextBox
-                Mynewrequest.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" & vbNewLine)
-                Mynewrequest.AppendText("<style>" & vbNewLine)
-                Mynewrequest.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" & vbNewLine)
-                Mynewrequest.AppendText(".tabs li {	display: block;font-size:24px;}" & vbNewLine)
-                Mynewrequest.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" & vbNewLine)
-                Mynewrequest.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " & vbNewLine)
-                Mynewrequest.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" & vbNewLine)
-                Mynewrequest.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" & vbNewLine)
-                Mynewrequest.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" & vbNewLine)
-                Mynewrequest.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" & vbNewLine)
-                Mynewrequest.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" & vbNewLine)
-                Mynewrequest.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" & vbNewLine)
-                Mynewrequest.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" & vbNewLine)
-                Mynewrequest.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" & vbNewLine)
-                Mynewrequest.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
-                Mynewrequest.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" & vbNewLine)
-                Mynewrequest.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" & vbNewLine)
-                Mynewrequest.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" & vbNewLine)
-                Mynewrequest.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
-                Mynewrequest.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" & vbNewLine)
-                Mynewrequest.AppendText("</style></HEAD><body>" & vbNewLine)
+                Dim rtb As New RichTextBox
+                rtb.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" & vbNewLine)
+                rtb.AppendText("<style>" & vbNewLine)
+                rtb.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" & vbNewLine)
+                rtb.AppendText(".tabs li {	display: block;font-size:24px;}" & vbNewLine)
+                rtb.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" & vbNewLine)
+                rtb.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " & vbNewLine)
+                rtb.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" & vbNewLine)
+                rtb.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" & vbNewLine)
+                rtb.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" & vbNewLine)
+                rtb.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" & vbNewLine)
+                rtb.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" & vbNewLine)
+                rtb.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" & vbNewLine)
+                rtb.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" & vbNewLine)
+                rtb.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" & vbNewLine)
+                rtb.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
+                rtb.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" & vbNewLine)
+                rtb.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" & vbNewLine)
+                rtb.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" & vbNewLine)
+                rtb.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
+                rtb.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" & vbNewLine)
+                rtb.AppendText("</style></HEAD><body>" & vbNewLine)
                 ' The title from txt_felmerocim and the current date go into the page header. The
                 ' title is set with the OK button and inserted into the HTML as it is.
-                Mynewrequest.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" & vbNewLine)
-                Mynewrequest.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " & txt_felmerocim.Text & "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & Date.Now.ToString("yyyy.MM.dd - HH:mm:ss") & "</FONT> </div></div>" & vbNewLine)
-                Mynewrequest.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" & vbNewLine)
-                Mynewrequest.AppendText("				</div> " & vbNewLine)
+                rtb.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" & vbNewLine)
+                rtb.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " & txt_felmerocim.Text & "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & Date.Now.ToString("yyyy.MM.dd - HH:mm:ss") & "</FONT> </div></div>" & vbNewLine)
+                rtb.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" & vbNewLine)
+                rtb.AppendText("				</div> " & vbNewLine)
 
                 If chk_megoldasok_tanar.Checked = True Then
                     If chk_Acsoport.Checked = True Then
-                        Mynewrequest.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("<TD>Megoldások</TD >")
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                        rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("<TD>Megoldások</TD >")
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
 
-                        If fleet_databaze.Items.Count > -1 Then
-                            For i = 0 To fleet_databaze.Items.Count - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
+                        If feladat_databaze.Items.Count > -1 Then
+                            For i = 0 To feladat_databaze.Items.Count - 1
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
                                 ' Cells containing data\ hold an image path and are written as an
                                 ' img tag. All other cells are written as text.
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(2).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(3).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(2).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(3).Text & "</TD >")
 
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
 
@@ -219,49 +219,49 @@ Public Class teszt_nyomtatas
                     ' separated by an empty cell.
                     If chk_ABcsoport.Checked = True Then
                         ''Tanári változat AB csoport megoldásokkal:
-                        Mynewrequest.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("<TD>Megoldások</TD >")
-                        Mynewrequest.AppendText("<TD>Megjegyzés</TD >")
-                        Mynewrequest.AppendText("<TD ></TD >")
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>B csoport</TD >")
-                        Mynewrequest.AppendText("<TD>Megoldások</TD >")
-                        Mynewrequest.AppendText("<TD>Megjegyzés</TD >")
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                        rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("<TD>Megoldások</TD >")
+                        rtb.AppendText("<TD>Megjegyzés</TD >")
+                        rtb.AppendText("<TD ></TD >")
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>B csoport</TD >")
+                        rtb.AppendText("<TD>Megoldások</TD >")
+                        rtb.AppendText("<TD>Megjegyzés</TD >")
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
 
                         Dim megfelez As Integer
                         ' Half the rows, rounded up. With 20 rows, megfelez is 10 and row 0 pairs
                         ' with row 10. With an odd count such as 5, megfelez is 3, row 2 asks for
                         ' row 5, the index is out of range, and the Catch at the end shows the
                         ' odd-count message.
-                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                        If fleet_databaze.Items.Count > -1 Then
+                        megfelez = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                        If feladat_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(2).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(3).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD ></TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(2).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(3).Text & "</TD >")
+                                rtb.AppendText("<TD ></TD >")
                                 ' The B cell shows the number of row i, not row i + megfelez. This
                                 ' way both groups are numbered from 1 on the printed sheet.
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
                                 ' Group B is the second half of the list. With A/B on, the import
                                 ' doubles the count so that each half holds one group.
-                                If fleet_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
+                                If feladat_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(2).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(3).Text & "</TD >")
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(2).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(3).Text & "</TD >")
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
                     End If
@@ -270,69 +270,69 @@ Public Class teszt_nyomtatas
                     ' The student version for group A lists every row with its number and task
                     ' only. Columns 2 and 3 are left out, so solutions stay off the sheet.
                     If chk_Acsoport.Checked = True Then
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
-                        If fleet_databaze.Items.Count > -1 Then
-                            For i = 0 To fleet_databaze.Items.Count - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
+                        If feladat_databaze.Items.Count > -1 Then
+                            For i = 0 To feladat_databaze.Items.Count - 1
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
                     End If
                     ' The student A/B layout shows only the number and the task for each group,
                     ' with no solutions or remarks.
                     If chk_ABcsoport.Checked = True Then
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("<TD ></TD >")
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>B csoport</TD >")
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("<TD ></TD >")
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>B csoport</TD >")
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
                         Dim megfelez As Integer
-                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                        If fleet_databaze.Items.Count > -1 Then
+                        megfelez = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                        If feladat_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD ></TD >")
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                rtb.AppendText("<TD ></TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
 
-                                If fleet_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
+                                If feladat_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
                     End If
                 End If
-                Mynewrequest.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" & vbCrLf)
-                Mynewrequest.AppendText("" & vbCrLf)
+                rtb.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" & vbCrLf)
+                rtb.AppendText("" & vbCrLf)
                 ' The file name is built again here from DateTime.Now. It follows the same scheme
                 ' as nev above: which checkbox is ticked decides whether it is a teacher or
                 ' student file and whether it holds A or A/B.
                 If chk_megoldasok_tanar.Checked = True Then
-                    If chk_Acsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_A_Tanari_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
-                    If chk_ABcsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_AB_Tanari" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_Acsoport.Checked = True Then rtb.SaveFile("Teszt_A_Tanari_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_Tanari" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
                 End If
                 If Not chk_megoldasok_tanar.Checked Then
-                    If chk_Acsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_A_diak_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
-                    If chk_ABcsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_AB_diak" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_Acsoport.Checked = True Then rtb.SaveFile("Teszt_A_diak_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_diak" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
                 End If
-                Mynewrequest.Dispose()
+                rtb.Dispose()
             End If
 
             ' This branch builds the same markup as the one above. Any change to the layout must
@@ -345,161 +345,161 @@ Public Class teszt_nyomtatas
                     Exit Sub
                 End If
 
-                Dim Mynewrequest As New RichTextBox
-                Mynewrequest.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" & vbNewLine)
-                Mynewrequest.AppendText("<style>" & vbNewLine)
-                Mynewrequest.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" & vbNewLine)
-                Mynewrequest.AppendText(".tabs li {	display: block;font-size:24px;}" & vbNewLine)
-                Mynewrequest.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" & vbNewLine)
-                Mynewrequest.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " & vbNewLine)
-                Mynewrequest.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" & vbNewLine)
-                Mynewrequest.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" & vbNewLine)
-                Mynewrequest.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" & vbNewLine)
-                Mynewrequest.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" & vbNewLine)
-                Mynewrequest.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" & vbNewLine)
-                Mynewrequest.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" & vbNewLine)
-                Mynewrequest.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" & vbNewLine)
-                Mynewrequest.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" & vbNewLine)
-                Mynewrequest.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
-                Mynewrequest.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" & vbNewLine)
-                Mynewrequest.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" & vbNewLine)
-                Mynewrequest.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" & vbNewLine)
-                Mynewrequest.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
-                Mynewrequest.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" & vbNewLine)
-                Mynewrequest.AppendText("</style></HEAD><body>" & vbNewLine)
-                Mynewrequest.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" & vbNewLine)
-                Mynewrequest.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " & txt_felmerocim.Text & "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & Date.Now.ToString("yyyy.MM.dd - HH:mm:ss") & "</FONT> </div></div>" & vbNewLine)
-                Mynewrequest.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" & vbNewLine)
-                Mynewrequest.AppendText("				</div> " & vbNewLine)
+                Dim rtb As New RichTextBox
+                rtb.AppendText("<HTML><HEAD><TITLE>MATH Exports</TITLE>" & vbNewLine)
+                rtb.AppendText("<style>" & vbNewLine)
+                rtb.AppendText(".tabs {    width: 1100px;    float: none;    list-style: none;    padding: 00;    margin: 0px auto;font-size:24px;}" & vbNewLine)
+                rtb.AppendText(".tabs li {	display: block;font-size:24px;}" & vbNewLine)
+                rtb.AppendText(".labels:after {	content: '';	display: table;	clear: both;		font: 67.5%; font-size:14px; text-transform: uppercase;}" & vbNewLine)
+                rtb.AppendText(".tabs label {	display: block;	float: left;  padding: 10px 20px 10px 33px ; " & vbNewLine)
+                rtb.AppendText("	padding: 10px 10px 10px 10px;	style: bold;    color: #FFFFFF;    font-size:14px;    font-weight: normal;    background: #1e1e1e;    cursor: pointer;}" & vbNewLine)
+                rtb.AppendText(".tab-content {    display: none;    width: 99%;    padding: 3px;font-size:24px;    border:0px solid #ccc;    border-top: 10px solid #74A91C;}" & vbNewLine)
+                rtb.AppendText(".tabs input[type=radio] {    display:none;}[id^=tab]:checked ~ div[id^=tab-content] {    display: block;}[id^=tab]:checked ~ [id^=label]  {    background: #74A91C;    color: white;}" & vbNewLine)
+                rtb.AppendText("#eb_body_real a,div.boltbox a{text-decoration:none;color:#000000;cursor:pointer;}table.mail{border:1px solid #000;width:100%;border-collapse:collapse;}table.mail th,table.mail td{padding:2px;}" & vbNewLine)
+                rtb.AppendText("table.mail th,table.mail th a{background-color:#333333;color:#fff!important;}table.mail tbody tr{background-color:;}table.mail tbody tr:hover,table.mail tbody tr.uj:hover{background-color:#AFFF2A;}" & vbNewLine)
+                rtb.AppendText("table.mail tbody tr.uj{background-color:#F3DB15;color:#000;}table.mail tbody td,table.mail tbody th{border-bottom:1px dashed #000;}" & vbNewLine)
+                rtb.AppendText(".ContentFallbackTextnagy_corona {  width: 87%;	padding-left: 80px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px;" & vbNewLine)
+                rtb.AppendText(" background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;	  font-size:18px;;" & vbNewLine)
+                rtb.AppendText("		 text-align: left;		  font-size: 1.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
+                rtb.AppendText(".Contentgreen_uj{  display: block;  margin: 0px 0px 0px 0px;  float: left;  font-family: calibri, sans-serif;   font-weight: normal;	padding-left: 2px;" & vbNewLine)
+                rtb.AppendText("	padding-right:2px;	 padding-top: 10px;  padding-bottom: 10px;      font-weight: 4500;    font-size: 1.9em; background-color: RGBA(136,197,32,0.9);    width: 3.2em;    text-align: center;	Height: 2.0em;}" & vbNewLine)
+                rtb.AppendText(".ContentFallbackTextnagy_uj {  width: 87%;	padding-left: 95px;	padding-right: 0px;	 padding-top: 10px;  padding-bottom: 10px; background:#D2D2D2;     border: solid RGBA(136,197,32,0.4) 0px;   	   font-family:Calibri, sans-serif;" & vbNewLine)
+                rtb.AppendText("	  font-size:18px;;		 text-align: left;		  font-size: 2.1em;    color: #000;	box-shadow:  0 0px 8px 0 rgba(0, 0, 0, 0.0), 0 20px 50px 0 rgba(0, 0, 0, 0.19);	  text-transform: uppercase;}" & vbNewLine)
+                rtb.AppendText(".nagybetu {   text-transform: uppercase;   font-family:Calibri, sans-serif;}" & vbNewLine)
+                rtb.AppendText("</style></HEAD><body>" & vbNewLine)
+                rtb.AppendText("<div id=ContentFallback class=ContentFallback></B><p></FONT></div>" & vbNewLine)
+                rtb.AppendText("<div class=ContentFallbackTextnagy_uj><div class=nagybetu>&nbsp;&nbsp;MATH export: " & txt_felmerocim.Text & "<BR><FONT SIZE=+1>&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & Date.Now.ToString("yyyy.MM.dd - HH:mm:ss") & "</FONT> </div></div>" & vbNewLine)
+                rtb.AppendText("<P>&nbsp;<P><div id=reftab>    <ul class=tabs>        <li class=labels>            		            </li>" & vbNewLine)
+                rtb.AppendText("				</div> " & vbNewLine)
                 If chk_megoldasok_tanar.Checked = True Then
                     If chk_Acsoport.Checked = True Then
-                        Mynewrequest.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("<TD>Megoldások</TD >")
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                        rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("<TD>Megoldások</TD >")
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
 
-                        If fleet_databaze.Items.Count > -1 Then
-                            For i = 0 To fleet_databaze.Items.Count - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                        If feladat_databaze.Items.Count > -1 Then
+                            For i = 0 To feladat_databaze.Items.Count - 1
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(2).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(3).Text & "</TD >")
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(2).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(3).Text & "</TD >")
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
 
                     End If
                     If chk_ABcsoport.Checked = True Then
                         ''Tanári változat AB csoport megoldásokkal:
-                        Mynewrequest.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("<TD>Megoldások</TD >")
-                        Mynewrequest.AppendText("<TD>Megjegyzés</TD >")
-                        Mynewrequest.AppendText("<TD ></TD >")
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>B csoport</TD >")
-                        Mynewrequest.AppendText("<TD>Megoldások</TD >")
-                        Mynewrequest.AppendText("<TD>Megjegyzés</TD >")
+                        rtb.AppendText("TANÁRI VÁLTOZAT - MEGOLDÁSOKKAL " & vbCrLf)
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("<TD>Megoldások</TD >")
+                        rtb.AppendText("<TD>Megjegyzés</TD >")
+                        rtb.AppendText("<TD ></TD >")
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>B csoport</TD >")
+                        rtb.AppendText("<TD>Megoldások</TD >")
+                        rtb.AppendText("<TD>Megjegyzés</TD >")
 
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
 
                         Dim megfelez As Integer
-                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                        If fleet_databaze.Items.Count > -1 Then
+                        megfelez = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                        If feladat_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(2).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(3).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD ></TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(2).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(3).Text & "</TD >")
+                                rtb.AppendText("<TD ></TD >")
 
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(2).Text & "</TD >")
-                                Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(3).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(2).Text & "</TD >")
+                                rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(3).Text & "</TD >")
 
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
                     End If
                 End If
                 If Not chk_megoldasok_tanar.Checked Then
                     If chk_Acsoport.Checked = True Then
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
-                        If fleet_databaze.Items.Count > -1 Then
-                            For i = 0 To fleet_databaze.Items.Count - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
+                        If feladat_databaze.Items.Count > -1 Then
+                            For i = 0 To feladat_databaze.Items.Count - 1
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
                     End If
                     If chk_ABcsoport.Checked = True Then
-                        Mynewrequest.AppendText("				<table class=mail><tbody> " & vbNewLine)
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>A csoport</TD >")
-                        Mynewrequest.AppendText("<TD ></TD >")
-                        Mynewrequest.AppendText("<TD width=50></TD >")
-                        Mynewrequest.AppendText("<TD>B csoport</TD >")
-                        Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                        rtb.AppendText("				<table class=mail><tbody> " & vbNewLine)
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>A csoport</TD >")
+                        rtb.AppendText("<TD ></TD >")
+                        rtb.AppendText("<TD width=50></TD >")
+                        rtb.AppendText("<TD>B csoport</TD >")
+                        rtb.AppendText("</Tr></Tr>" & vbCrLf)
                         Dim megfelez As Integer
-                        megfelez = Math.Ceiling(fleet_databaze.Items.Count / 2)
-                        If fleet_databaze.Items.Count > -1 Then
+                        megfelez = Math.Ceiling(feladat_databaze.Items.Count / 2)
+                        If feladat_databaze.Items.Count > -1 Then
                             For i = 0 To megfelez - 1
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i).SubItems(1).Text & "></TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("<TD ></TD >")
-                                Mynewrequest.AppendText("<TD width=50>" & fleet_databaze.Items(i).SubItems(0).Text & "</TD >")
-                                If fleet_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
-                                    Mynewrequest.AppendText("<TD><img src=" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
+                                rtb.AppendText("<TD ></TD >")
+                                rtb.AppendText("<TD width=50>" & feladat_databaze.Items(i).SubItems(0).Text & "</TD >")
+                                If feladat_databaze.Items(i + megfelez).SubItems(1).Text.Contains("data\") Then
+                                    rtb.AppendText("<TD><img src=" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "></TD >")
                                 Else
-                                    Mynewrequest.AppendText("<TD>" & fleet_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
+                                    rtb.AppendText("<TD>" & feladat_databaze.Items(i + megfelez).SubItems(1).Text & "</TD >")
                                 End If
-                                Mynewrequest.AppendText("</Tr></Tr>" & vbCrLf)
+                                rtb.AppendText("</Tr></Tr>" & vbCrLf)
                             Next
                         End If
                     End If
                 End If
-                Mynewrequest.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" & vbCrLf)
-                Mynewrequest.AppendText("" & vbCrLf)
+                rtb.AppendText("				</tbody></table>				</h3>           </div>        </li></ul></BODY></HTML>" & vbCrLf)
+                rtb.AppendText("" & vbCrLf)
                 If chk_megoldasok_tanar.Checked = True Then
-                    If chk_Acsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_A_Tanari_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
-                    If chk_ABcsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_AB_Tanari" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_Acsoport.Checked = True Then rtb.SaveFile("Teszt_A_Tanari_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_Tanari" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
 
                 End If
                 If Not chk_megoldasok_tanar.Checked Then
-                    If chk_Acsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_A_diak_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
-                    If chk_ABcsoport.Checked = True Then Mynewrequest.SaveFile("Teszt_AB_diak" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_Acsoport.Checked = True Then rtb.SaveFile("Teszt_A_diak_" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
+                    If chk_ABcsoport.Checked = True Then rtb.SaveFile("Teszt_AB_diak" & DateTime.Now.ToString("yyyyMMdd_HHmm") & ".html", RichTextBoxStreamType.PlainText)
 
                 End If
-                Mynewrequest.Dispose()
+                rtb.Dispose()
 
             End If
 
@@ -510,9 +510,9 @@ Public Class teszt_nyomtatas
             ' its own message, because 7 / 2 rounds to 4 and 4 * 2 is not 7. Other failures get
             ' the general one.
             Dim megfelez As Integer
-            megfelez = fleet_databaze.Items.Count
+            megfelez = feladat_databaze.Items.Count
             megfelez = megfelez / 2
-            If megfelez * 2 = fleet_databaze.Items.Count Then
+            If megfelez * 2 = feladat_databaze.Items.Count Then
                 MsgBox("Teszt: Nem sikerült a mentés, hiba lépett fel a programban. ", vbOKOnly, "MATH")
             Else
                 MsgBox("Teszt: Nem sikerült a mentés, Páratlan számú feladat. ", vbOKOnly, "MATH")
@@ -547,8 +547,8 @@ Public Class teszt_nyomtatas
     ''' and both the export and the A/B half split use it.
     ''' </summary>
     Private Sub SorszámozásJavításaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SorszámozásJavításaToolStripMenuItem.Click
-        For i = 0 To fleet_databaze.Items.Count - 1
-            fleet_databaze.Items(i).SubItems(0).Text = Convert.ToString(i + 1)
+        For i = 0 To feladat_databaze.Items.Count - 1
+            feladat_databaze.Items(i).SubItems(0).Text = Convert.ToString(i + 1)
         Next
     End Sub
 

@@ -14,7 +14,7 @@ Public Class FeladatlapTest
     End Function
 
     Private Shared Function Sorai(lap As Math_2021.teszt_nyomtatas) As String()()
-        Return lap.fleet_databaze.Items.Cast(Of ListViewItem)().Select(Function(s) s.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text).ToArray()).ToArray()
+        Return lap.feladat_databaze.Items.Cast(Of ListViewItem)().Select(Function(s) s.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text).ToArray()).ToArray()
     End Function
 
     Private Shared Function Mentes(lap As Math_2021.teszt_nyomtatas, minta As String) As String
@@ -72,7 +72,7 @@ Public Class FeladatlapTest
                    Assert.Contains("Ezen a néven már van egy teszt elmentve.", masodik(0))
 
                    ' Five rows cannot be split into two groups: nothing is saved.
-                   lap.fleet_databaze.Items.RemoveAt(5)
+                   lap.feladat_databaze.Items.RemoveAt(5)
                    lap.chk_megoldasok_tanar.Checked = True
                    For Each regi In IO.Directory.GetFiles(".", "Teszt_AB_Tanari*.html")
                        IO.File.Delete(regi)
@@ -99,7 +99,7 @@ Public Class FeladatlapTest
                    Assert.False(f.btn_adatokimportallasa.Visible)
                    Assert.Equal(feladatok, Sorai(lap).Select(Function(s) s(1)))
 
-                   lap.fleet_databaze.Items(0).Selected = True
+                   lap.feladat_databaze.Items(0).Selected = True
                    lap.FeladatEltávolításaToolStripMenuItem.PerformClick()
                    Assert.Equal({"2", "3"}, Sorai(lap).Select(Function(s) s(0)).ToArray())
                    lap.SorszámozásJavításaToolStripMenuItem.PerformClick()
