@@ -2415,10 +2415,9 @@ Partial Public Class Form1
             ' even by default, so 2.5 gives 2 and 3.5 gives 4. The Double is then narrowed to
             ' Integer, and a value beyond the Integer range would throw and end in the Catch.
             n = Math.Round(CType(txt_megoldás.Text, Double))
-            n = CType(Math.Round(CType(n, Decimal), 0), Integer)
             ' "N0" shows no decimals and groups digits with the current culture's separator, e.g.
             ' 34700 becomes "34,700" under en-US; other cultures use their own group sign.
-            txt_ezresekrebontas.Text = "Megjegyzés: " & CType(n, Integer).ToString("N0")
+            txt_ezresekrebontas.Text = "Megjegyzés: " & n.ToString("N0")
         Catch ex As Exception
             txt_ezresekrebontas.Text = "Megjegyzés: -"
         End Try
