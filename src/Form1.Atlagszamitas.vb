@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private Sub ÁtlagszámításToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÁtlagszámításToolStripMenuItem.Click
         txt_feladat.Visible = True
         pic_feladat.Visible = False
